@@ -1,0 +1,51 @@
+Partial Public Class mFrm顧客範囲
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents rbn2_1 As System.Windows.Forms.RadioButton
+    Public WithEvents chk1_6 As System.Windows.Forms.CheckBox
+    Public WithEvents chk2_6 As System.Windows.Forms.CheckBox
+    Public WithEvents rbn1_6 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_6 As System.Windows.Forms.RadioButton
+    Public WithEvents dgvTEST1 As System.Windows.Forms.DataGridView
+    Public WithEvents dgvTEST2 As System.Windows.Forms.DataGridView
+    Public WithEvents rbn3_3 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_2 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_1 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_4 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_6 As System.Windows.Forms.RadioButton
+    Public WithEvents gbox_rbn_3 As System.Windows.Forms.GroupBox
+    Public WithEvents rbn3_5 As System.Windows.Forms.RadioButton
+    Public WithEvents txt誕生基準日To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl誕生基準日 As System.Windows.Forms.Label
+    Public WithEvents txt誕生基準日From As NnsTextBox.NnsTextBox
+    Public WithEvents txt年齢To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl年齢から As System.Windows.Forms.Label
+    Friend WithEvents lbl年齢 As System.Windows.Forms.Label
+    Public WithEvents txt年齢From As NnsTextBox.NnsTextBox
+    Public WithEvents txt生年月日To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl生年月日 As System.Windows.Forms.Label
+    Public WithEvents txt生年月日From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl生年月日から As System.Windows.Forms.Label
+    Public WithEvents txt地区To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl地区から As System.Windows.Forms.Label
+    Friend WithEvents lbl地区 As System.Windows.Forms.Label
+    Public WithEvents txt地区From As NnsTextBox.NnsTextBox
+    Public WithEvents txt郵便To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl郵便NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl郵便から As System.Windows.Forms.Label
+    Friend WithEvents lbl郵便NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl郵便 As System.Windows.Forms.Label
+    Public WithEvents txt郵便From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl郵便Note As System.Windows.Forms.Label
+    Friend WithEvents cbo郵便To As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo郵便From As System.Windows.Forms.ComboBox
+    Public WithEvents txtランクto As NnsTextBox.NnsTextBox
+    Friend WithEvents lblランクから As System.Windows.Forms.Label
+    Friend WithEvents lblランク As System.Windows.Forms.Label
+    Public WithEvents txtランクFrom As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl誕生基準日Note As System.Windows.Forms.Label
+    Friend WithEvents lbl年齢Note As System.Windows.Forms.Label
+    Friend WithEvents lbl生年月日Note As System.Windows.Forms.Label
+    Friend WithEvents lbl地区Note As System.Windows.Forms.Label
+    Friend WithEvents lblランクNote As System.Windows.Forms.Label
+End Class

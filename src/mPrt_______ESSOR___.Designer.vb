@@ -1,0 +1,55 @@
+Partial Public Class mFrm顧客範囲
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl店舗 As System.Windows.Forms.Label
+    Friend WithEvents lbl分類 As System.Windows.Forms.Label
+    Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl部門 As System.Windows.Forms.Label
+    Friend WithEvents lbl日付 As System.Windows.Forms.Label
+    Friend WithEvents lbl部門から As System.Windows.Forms.Label
+    Friend WithEvents lbl分類から As System.Windows.Forms.Label
+    Friend WithEvents lbl店舗から As System.Windows.Forms.Label
+    Friend WithEvents lbl日付NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl店舗NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl分類NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl部門NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl部門NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl分類NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl店舗NmTo As System.Windows.Forms.Label
+    Friend WithEvents cbo部門From As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo分類From As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo店舗From As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo部門To As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo分類To As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo店舗To As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo日付From As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMemo1 As System.Windows.Forms.Label
+    Friend WithEvents lbl店舗Note As System.Windows.Forms.Label
+    Friend WithEvents lbl日付Note As System.Windows.Forms.Label
+    Friend WithEvents lbl分類Note As System.Windows.Forms.Label
+    Friend WithEvents lbl部門Note As System.Windows.Forms.Label
+    Friend WithEvents lbl日付から As System.Windows.Forms.Label
+    Friend WithEvents cbo日付To As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl日付NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl年月NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl年月 As System.Windows.Forms.Label
+    Friend WithEvents lbl年月Note As System.Windows.Forms.Label
+    Friend WithEvents cbo年月From As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl年月から As System.Windows.Forms.Label
+    Friend WithEvents cbo年月To As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl年月NmTo As System.Windows.Forms.Label
+    Friend WithEvents chk2_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl商品NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl商品から As System.Windows.Forms.Label
+    Friend WithEvents lbl商品NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl商品 As System.Windows.Forms.Label
+    Friend WithEvents lbl商品Note As System.Windows.Forms.Label
+    Friend WithEvents cbo商品To As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo商品From As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl得意先NmTo As System.Windows.Forms.Label
+    Friend WithEvents lbl得意先から As System.Windows.Forms.Label
+    Friend WithEvents lbl得意先NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl得意先 As System.Windows.Forms.Label
+    Friend WithEvents lbl得意先Note As System.Windows.Forms.Label
+    Friend WithEvents cbo得意先to As System.Windows.Forms.ComboBox
+End Class
