@@ -39,12 +39,12 @@ Module modExample
 
         With mfrm.gudtラジオボックス項目Data(2)
             .mintFlag = 1 : .mstrGbxNm = "集計単位" : .mintLocationX = 640 : .mintLocationY = 96 : .mintSizeWidth = 340 : .mintSizeHeight = 130
-            .mblnchkNm1Flag = True : .mstrchkNm1 = strRbn(1) : .mintchkNm1_X = 16 : .mintchkNm1_Y = 24 : .mblnchkNm1_Chk = True
+            .mblnchkNm1Flag = True : .mstrchkNm1 = strRbn(1) : .mintchkNm1_X = 16 : .mintchkNm1_Y = 24
             .mblnchkNm2Flag = True : .mstrchkNm2 = strRbn(2) : .mintchkNm2_X = 16 : .mintchkNm2_Y = 56
             .mblnchkNm3Flag = True : .mstrchkNm3 = strRbn(3) : .mintchkNm3_X = 16 : .mintchkNm3_Y = 88
             .mblnchkNm4Flag = True : .mstrchkNm4 = strRbn(4) : .mintchkNm4_X = 176 : .mintchkNm4_Y = 24
             .mblnchkNm5Flag = True : .mstrchkNm5 = strRbn(5) : .mintchkNm5_X = 176 : .mintchkNm5_Y = 56
-            .mblnchkNm6Flag = True : .mstrchkNm6 = strRbn(6) : .mintchkNm6_X = 176 : .mintchkNm6_Y = 88
+            .mblnchkNm6Flag = True : .mstrchkNm6 = strRbn(6) : .mintchkNm6_X = 176 : .mintchkNm6_Y = 88 : .mblnchkNm6_Chk = True
         End With
         With mfrm.gudtチェックボックス項目Data(1)
             .mintFlag = 1 : .mstrGbxNm = "出力条件" : .mintLocationX = 640 : .mintLocationY = 240 : .mintSizeWidth = 340 : .mintSizeHeight = 100

@@ -1,0 +1,92 @@
+'   テストの下準備: テスト用データベース、呼び出し側と同じ項目設定の画面、キー操作
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+Module modテスト基盤
+    Private ReadOnly mthOnKeyDown As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    '   実行フォルダの mate.db を src/schema.sql とテストデータで作り直す
+    Public Sub subDB作成()
+        Dim strDir As String = AppDomain.CurrentDomain.BaseDirectory
+        IO.File.Delete(IO.Path.Combine(strDir, "mate.db"))
+        Using cnn As New SqliteConnection("Data Source=" & IO.Path.Combine(strDir, "mate.db"))
+            cnn.Open()
+            For Each strFile As String In {"schema.sql", "testdata.sql"}
+                Using cmd As New SqliteCommand(IO.File.ReadAllText(IO.Path.Combine(strDir, strFile)), cnn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    '   全 15 項目(範囲・コピーあり)、ラジオ 2 の 6 択(6: 期間指定)、チェック 1 の画面
+    Public Function fnc画面(Optional ByVal sub設定 As Action(Of mFrm顧客範囲) = Nothing) As mFrm顧客範囲
+        Dim lngFrom() As Long = {0, 1, 0, 0, 1, 10, 1001, 1, 0, 20, 0, 1, 1, 1000001, 1, 0}
+        Dim lngTo() As Long = {0, 3, 0, 0, 3, 30, 1003, 100, 0, 29, 0, 99, 9, 5300001, 100, 99999999}
+        Dim intByte() As Integer = {0, 5, 6, 8, 4, 4, 13, 9, 8, 3, 8, 5, 2, 7, 4, 8}
+        Dim frm As New mFrm顧客範囲
+
+        subDB作成()
+        For i As Integer = 1 To 15
+            With frm.gudt項目Data(i)
+                .mstrName = "項目" & i
+                .mintFlag = 1
+                .mintPosX = 20
+                .mintPosY = 60 + i * 36
+                .mintIndex = i
+                .mintTabStop = 1
+                .mintToTxtFlag = 1
+                .mlngInitFrom = lngFrom(i)
+                .mlngInitTo = lngTo(i)
+                .mintNnsMaxByte = intByte(i)
+                .mintCopyFlag = 1
+                .mstrMemo1 = "メモ" & i
+            End With
+        Next
+        With frm.gudtラジオボックス項目Data(2)
+            .mintFlag = 1 : .mstrGbxNm = "集計単位" : .mintLocationX = 640 : .mintLocationY = 96 : .mintSizeWidth = 340 : .mintSizeHeight = 130
+            .mblnchkNm1Flag = True : .mstrchkNm1 = "日別" : .mblnchkNm2Flag = True : .mstrchkNm2 = "週別"
+            .mblnchkNm6Flag = True : .mstrchkNm6 = "期間指定" : .mblnchkNm6_Chk = True
+        End With
+        With frm.gudtチェックボックス項目Data(1)
+            .mintFlag = 1 : .mstrGbxNm = "出力条件" : .mintLocationX = 640 : .mintLocationY = 240 : .mintSizeWidth = 340 : .mintSizeHeight = 100
+            .mblnchkNm1Flag = True : .mstrchkNm1 = "退会者を含む" : .mblnchkNm2Flag = True : .mstrchkNm2 = "DM不要を除く"
+        End With
+        ReDim frm.gudtCommandData(1)
+        frm.Fkey(1) = True
+        frm.Fkey(3) = True
+        frm.Fkey(12) = True
+        frm.Fkey(13) = True
+        If sub設定 IsNot Nothing Then sub設定(frm)
+        frm.Show()
+        subイベント処理()
+        Return frm
+    End Function
+
+    Public Sub subイベント処理()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    '   キー押下: フォームの KeyPreview、次にフォーカスのあるコントロール
+    Public Sub subキー(ByVal frm As Form, ByVal key As Keys)
+        Dim e As New KeyEventArgs(key)
+        mthOnKeyDown.Invoke(frm, {e})
+        If Not e.Handled AndAlso frm.ActiveControl IsNot Nothing Then mthOnKeyDown.Invoke(frm.ActiveControl, {e})
+        subイベント処理()
+    End Sub
+
+    '   ボックスに入って打ち込み、Tab(または Enter)で離れる
+    Public Sub sub入力(ByVal frm As Form, ByVal txt As TextBox, ByVal strText As String, Optional ByVal key As Keys = Keys.Tab)
+        txt.Focus()
+        subイベント処理()
+        txt.Text = strText
+        If key = Keys.Tab Then
+            frm.SelectNextControl(txt, True, True, True, True)
+            subイベント処理()
+        Else
+            subキー(frm, key)
+        End If
+    End Sub
+End Module
