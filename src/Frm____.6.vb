@@ -400,7 +400,7 @@ Partial Public Class mFrm顧客範囲
             Exit Sub
         End If
 
-        Me.ActiveControl.Tag = 5
+        Me.ActiveControl.Tag = C_郵便F
         Call subタグ処理()
     End Sub
 

@@ -692,7 +692,7 @@ Partial Public Class mFrm顧客範囲
             Case 19, 20
                 lblMemo1.Text = gudt項目Data(10).mstrMemo1
             Case 21, 22
-                lblMemo1.Text = gudt項目Data(7).mstrMemo1
+                lblMemo1.Text = gudt項目Data(11).mstrMemo1
             Case 23, 24
                 lblMemo1.Text = gudt項目Data(12).mstrMemo1
             Case 27, 28

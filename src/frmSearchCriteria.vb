@@ -330,6 +330,16 @@ Partial Public Class mFrm顧客範囲
             cntRbn3(i).Tag = i
         Next i
 
+        'チェックボックスも同様に結び付け、番号をタグに
+        Dim chk1() As CheckBox = {Nothing, chk1_1, chk1_2, chk1_3, chk1_4, chk1_5, chk1_6}
+        Dim chk2() As CheckBox = {Nothing, chk2_1, chk2_2, chk2_3, chk2_4, chk2_5, chk2_6}
+        For i = 1 To 6
+            AddHandler chk1(i).CheckedChanged, AddressOf subChk1_Change
+            AddHandler chk2(i).CheckedChanged, AddressOf subChk2_Change
+            chk1(i).Tag = i
+            chk2(i).Tag = i
+        Next i
+
         '   タイトルバーにVerNoを付加 2005.01.17
         Me.Text = Me.Text & "(範囲指定 " & Me.ProductVersion & ")"
 

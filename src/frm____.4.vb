@@ -274,7 +274,7 @@ Partial Public Class mFrm顧客範囲
             ' one copy.
             If e.KeyCode = Keys.Enter Then
                 If txt生年月日From.Text <> Nothing Then                 '未入力時以外
-                    If IsDate(Format(CType(Replace(txt生年月日From.Text, "/", ""), Integer), "0000/00/00")) = False Then '日付チェック
+                    If IsDate(Format(CType(Replace(txt生年月日From.Text, "/", ""), Integer), "0000/00/00")) = True Then '日付チェック
                         mblnFromTo = True
                     End If
                 End If
@@ -339,7 +339,7 @@ Partial Public Class mFrm顧客範囲
 
         ' The tag is set on whichever control has focus, not on the label.
         If gudt項目Data(10).mintToTxtFlag <> 1 Then
-            Me.ActiveControl.Tag = 5
+            Me.ActiveControl.Tag = C_生年月日F
             Call subタグ処理()
         End If
 

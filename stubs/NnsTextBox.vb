@@ -84,12 +84,12 @@ Namespace NnsTextBox
         '   空は可。バイト数・半角・数値範囲・日付(年月)を調べる
         Private Function fnc入力チェック() As Boolean
             Dim strValue As String = fnc区切り除去(Text)
-            Dim intByte As Integer = mencShift_JIS.GetByteCount(Text)
+            Dim intByte As Integer = mencShift_JIS.GetByteCount(strValue)
             Dim lngValue As Long
 
             If Text = "" Then Return True
             If NnsMaxByte > 0 AndAlso intByte > NnsMaxByte Then Return False
-            If NnsMode <> USE_MODE.制限なし AndAlso intByte <> Text.Length Then Return False
+            If NnsMode <> USE_MODE.制限なし AndAlso intByte <> strValue.Length Then Return False
             If NnsMaxValue = 0 AndAlso NnsMinValue = 0 Then Return True
 
             For Each chr As Char In strValue

@@ -90,3 +90,49 @@ Module modテスト基盤
         End If
     End Sub
 End Module
+
+'   モーダルのダイアログ(検索・カレンダー・パスワード・メッセージ)が出たら、予約した順に操作する
+Public Class clsダイアログ応答
+    Private WithEvents mtmr As New Timer With {.Interval = 50}
+    Private mque As New Queue(Of Action(Of Form))
+    Private mlst表示 As New List(Of Form)
+    Public mlst履歴 As New List(Of Form)
+
+    Public Sub New(ByVal ParamArray acts() As Action(Of Form))
+        For Each act As Action(Of Form) In acts
+            mque.Enqueue(act)
+        Next
+        mtmr.Start()
+    End Sub
+
+    Private Sub mtmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mtmr.Tick
+        mlst表示.RemoveAll(Function(frm) Not frm.Visible)
+        For Each frm As Form In Application.OpenForms
+            If frm.Visible AndAlso frm.Modal AndAlso Not mlst表示.Contains(frm) Then
+                mlst表示.Add(frm)
+                mlst履歴.Add(frm)
+                If mque.Count = 0 Then
+                    frm.Close()
+                Else
+                    mque.Dequeue()(frm)
+                End If
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub sub終了()
+        mtmr.Stop()
+    End Sub
+
+    '   検索ダイアログで lngCD の行を選ぶ
+    Public Shared Function fnc選択(ByVal lngCD As Long) As Action(Of Form)
+        Return Sub(frm)
+                   Dim dlg As frmMASTER_GET.mfrmMASTER_GET = CType(frm, frmMASTER_GET.mfrmMASTER_GET)
+                   For i As Integer = 0 To dlg.dtb一覧.Rows.Count - 1
+                       If CLng(dlg.dtb一覧.Rows(i)("CD")) = lngCD Then dlg.lst一覧.SelectedIndex = i
+                   Next
+                   dlg.btnOK.PerformClick()
+               End Sub
+    End Function
+End Class

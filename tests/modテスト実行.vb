@@ -5,10 +5,12 @@ Imports NUnit.Framework.Internal
 
 Module modテスト実行
     <STAThread()>
-    Function Main() As Integer
+    Function Main(ByVal args() As String) As Integer
+        Dim filter As TestFilter = TestFilter.Empty
+        If args.Length > 0 Then filter = TestFilter.FromXml("<filter><name re=""1"">" & args(0) & "</name></filter>")
         Dim runner As New NUnitTestAssemblyRunner(New DefaultTestAssemblyBuilder())
         runner.Load(GetType(modテスト実行).Assembly, New Dictionary(Of String, Object) From {{"NumberOfTestWorkers", 0}})
-        Dim result As ITestResult = runner.Run(TestListener.NULL, TestFilter.Empty)
+        Dim result As ITestResult = runner.Run(TestListener.NULL, filter)
         sub失敗表示(result)
         Console.WriteLine("{0} passed, {1} failed", result.PassCount, result.FailCount)
         Return If(result.FailCount = 0 AndAlso result.PassCount > 0, 0, 1)
