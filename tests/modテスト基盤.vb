@@ -77,6 +77,18 @@ Module modテスト基盤
         subイベント処理()
     End Sub
 
+    '   入力ボックスから離れる(チェックボックスへ)
+    Public Sub sub離れる(ByVal frm As mFrm顧客範囲)
+        frm.chk1_1.Focus()
+        subイベント処理()
+    End Sub
+
+    '   コントロールのイベントを起こす(On... を呼ぶ): クリック・選択などの操作の代わり
+    Public Sub sub発生(ByVal ctl As Object, ByVal strOn As String, ByVal e As EventArgs)
+        ctl.GetType().GetMethod(strOn, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+        subイベント処理()
+    End Sub
+
     '   ボックスに入って打ち込み、Tab(または Enter)で離れる
     Public Sub sub入力(ByVal frm As Form, ByVal txt As TextBox, ByVal strText As String, Optional ByVal key As Keys = Keys.Tab)
         txt.Focus()
