@@ -527,6 +527,8 @@ Partial Public Class mFrm顧客範囲
                             lbl郵便NmTo.Text = Fnc郵便番号名称取得(CInt(Replace(txt郵便To.Text, "-", "")))
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
                         Case C_担当者変更
+                            ' 選択済みなので、ダイアログ表示前に立てた取消は使い終わり(フォーカスの無い開始時も)
+                            mblnChk_Cancel = False
                             sub担当者変更(.mlngOutCD, True)
                             CntFP.cntsubFP_Disp(1)
                     End Select
