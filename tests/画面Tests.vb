@@ -40,3 +40,82 @@ Public Class 画面Tests
         Assert.AreEqual({"1", "本店", "29"}, {mfrm.txt店舗From.Text, mfrm.lbl店舗NmFrom.Text, mfrm.txt年齢To.Text})
     End Sub
 End Class
+
+'   開始と終了: 接続、チェック・ラジオ、呼び出し側へのイベント(issue 6)
+<TestFixture()>
+Public Class 開始終了Tests
+    Private mfrm As mFrm顧客範囲
+
+    <TearDown()>
+    Public Sub 後始末()
+        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
+        mfrm = Nothing
+    End Sub
+
+    <Test()>
+    Public Sub 渡された接続は使って閉じず自分で開いた接続は閉じる()
+        Dim cnn As New System.Data.OracleClient.OracleConnection With {.ConnectionString = "Data Source=" & IO.Path.Combine(Application.StartupPath, "mate.db")}
+        Dim cnn自前 As System.Data.OracleClient.OracleConnection
+        subDB作成()
+        cnn.Open()
+        mfrm = fnc画面(Sub(f) f.mcnnMate = cnn)
+        Assert.AreSame(cnn, mfrm.gobjCommDB.mcnnMate)
+        Assert.AreEqual("本店", mfrm.lbl店舗NmFrom.Text)
+        mfrm.Close()
+        Assert.AreEqual(ConnectionState.Open, cnn.State)
+        cnn.Close()
+        mfrm = fnc画面()
+        cnn自前 = mfrm.mcnnMate
+        Assert.AreEqual(ConnectionState.Open, cnn自前.State)
+        mfrm.Close()
+        Assert.AreEqual(ConnectionState.Closed, cnn自前.State)
+    End Sub
+
+    <Test()>
+    Public Sub チェックとラジオは表題と状態を設定しグループ3は4件の時だけ()
+        mfrm = fnc画面(Sub(f)
+                           f.gudtチェックボックス項目Data(1).mblnchkNm2_Chk = True
+                           f.gudtラジオボックス項目Data(3).mintFlag = 1
+                           f.gudtラジオボックス項目Data(3).mstrGbxNm = "並び順"
+                       End Sub)
+        Assert.AreEqual({"出力条件", "DM不要を除く", "集計単位", "期間指定", "並び順"}, {mfrm.gbox_chk_1.Text, mfrm.chk1_2.Text, mfrm.gbox_rbn_2.Text, mfrm.rbn2_6.Text, mfrm.gbox_rbn_3.Text})
+        Assert.AreEqual({True, False, True, True, True}, {mfrm.chk1_2.Checked, mfrm.chk1_1.Checked, mfrm.rbn2_6.Checked, mfrm.chk1_2.Visible, mfrm.gbox_rbn_3.Visible})
+        mfrm.Close()
+        mfrm = fnc画面(Sub(f) ReDim Preserve f.gudtラジオボックス項目Data(2))
+        Assert.IsFalse(mfrm.gbox_rbn_3.Visible)
+    End Sub
+
+    <Test()>
+    Public Sub ラジオの変更は番号で届き選んだものが赤()
+        Dim intRbn As Integer
+        mfrm = fnc画面()
+        AddHandler mfrm.Frm顧客範囲_Rbn2Chg, Sub(e) If CType(mfrm.cntRbn2(e), RadioButton).Checked Then intRbn = e
+        mfrm.rbn2_2.Checked = True
+        Assert.AreEqual(2, intRbn)
+        Assert.AreEqual({Drawing.Color.Red, Drawing.Color.Black}, {mfrm.rbn2_2.ForeColor, mfrm.rbn2_6.ForeColor})
+    End Sub
+
+    <Test()>
+    Public Sub 閲覧専用の起動では選ばれていないラジオを使えない()
+        mfrm = fnc画面(Sub(f) f.gudtCommandData(1).mstrConnand = "閲覧")
+        Assert.AreEqual({False, False, True}, {mfrm.rbn2_1.Enabled, mfrm.rbn2_5.Enabled, mfrm.rbn2_6.Enabled})
+    End Sub
+
+    <Test()>
+    Public Sub 準備ができたらShownGoでボックスの番号でLostとTxtchgが届きタイトルに版()
+        Dim intShownGo As Integer = 0
+        Dim lst As New List(Of String)
+        mfrm = fnc画面(Sub(f)
+                           AddHandler f.Frm顧客範囲_ShownGo, Sub() intShownGo += 1
+                           AddHandler f.Frm顧客範囲_Lost, Sub(e) lst.Add("L" & e)
+                           AddHandler f.Frm顧客範囲_Txtchg, Sub(e) lst.Add("T" & e)
+                       End Sub)
+        Assert.AreEqual(1, intShownGo)
+        mfrm.txt分類From.Focus()
+        subイベント処理()
+        lst.Clear()
+        sub離れる(mfrm)
+        CollectionAssert.AreEquivalent({"L7", "T7"}, lst)
+        StringAssert.EndsWith("(範囲指定 " & mfrm.ProductVersion & ")", mfrm.Text)
+    End Sub
+End Class
