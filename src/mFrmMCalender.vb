@@ -12,12 +12,13 @@ Public Class mFrmMCalender
         Me.StartPosition = FormStartPosition.Manual
         Me.KeyPreview = True
         Me.Controls.Add(mclMCalender1)
-        Me.ClientSize = mclMCalender1.Size
     End Sub
 
-    '   選択日の月を開く
-    Private Sub mFrmMCalender_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    '   選択日の月を開き、カレンダー一枚の大きさにする
+    Private Sub mFrmMCalender_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         mclMCalender1.SetDate(mclMCalender1.SelectionEnd)
+        mclMCalender1.Size = mclMCalender1.SingleMonthSize
+        Me.ClientSize = mclMCalender1.Size
     End Sub
 
     Private Sub mclMCalender1_DateSelected(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles mclMCalender1.DateSelected

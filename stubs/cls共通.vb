@@ -43,7 +43,7 @@ Namespace cls共通
             Text = "パスワード"
             ClientSize = New Size(184, 80)
             FormBorderStyle = FormBorderStyle.FixedDialog
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
             Controls.AddRange({txtPassWord, btnOK, btnCancel})
             AcceptButton = btnOK
             CancelButton = btnCancel

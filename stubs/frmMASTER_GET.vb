@@ -40,7 +40,7 @@ Namespace frmMASTER_GET
         Public Sub New()
             Text = "検索"
             ClientSize = New Size(420, 360)
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
             Controls.AddRange({lst一覧, lbl条件, btnOK, btnCancel})
             AcceptButton = btnOK
             CancelButton = btnCancel

@@ -87,7 +87,9 @@ Public Class 項目Tests
     Public Sub 名称順のコンボで選んだコードと名称が揃いToへ写す()
         mfrm = fnc画面()
         Assert.AreEqual("アウトレット店", mfrm.cbo店舗From.GetItemText(mfrm.cbo店舗From.Items(0)))
-        mfrm.cbo店舗From.SelectedIndex = 1
+        For i As Integer = 0 To mfrm.cbo店舗From.Items.Count - 1
+            If mfrm.cbo店舗From.GetItemText(mfrm.cbo店舗From.Items(i)) = "本店" Then mfrm.cbo店舗From.SelectedIndex = i
+        Next
         sub発生(mfrm.cbo店舗From, "OnSelectionChangeCommitted", EventArgs.Empty)
         Assert.AreEqual({"1", "本店", "1", "本店"}, {mfrm.txt店舗From.Text, mfrm.lbl店舗NmFrom.Text, mfrm.txt店舗To.Text, mfrm.lbl店舗NmTo.Text})
     End Sub
