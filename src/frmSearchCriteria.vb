@@ -309,19 +309,22 @@ Partial Public Class mFrm顧客範囲
         cntRbn1(3) = rbn1_3
         cntRbn1(4) = rbn1_4
         cntRbn1(5) = rbn1_5
+        cntRbn1(6) = rbn1_6
         cntRbn2(1) = rbn2_1
         cntRbn2(2) = rbn2_2
         cntRbn2(3) = rbn2_3
         cntRbn2(4) = rbn2_4
         cntRbn2(5) = rbn2_5
+        cntRbn2(6) = rbn2_6
         cntRbn3(1) = rbn3_1
         cntRbn3(2) = rbn3_2
         cntRbn3(3) = rbn3_3
         cntRbn3(4) = rbn3_4
         cntRbn3(5) = rbn3_5
+        cntRbn3(6) = rbn3_6
 
         '   イベントハンドラー思想
-        For i = 1 To 5
+        For i = 1 To 6
             AddHandler cntRbn1(i).CheckedChanged, AddressOf subRbn1_Change
             AddHandler cntRbn2(i).CheckedChanged, AddressOf subRbn2_Change
             AddHandler cntRbn3(i).CheckedChanged, AddressOf subRbn3_Change

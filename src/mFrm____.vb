@@ -97,12 +97,12 @@ Partial Public Class mFrm顧客範囲
     Public cntTextBox(mintMax_項目) As System.Windows.Forms.TextBox
 
     '2007/02/15 ラジオボタン追加
-    Public cntRbn1(5) As RadioButton
+    Public cntRbn1(6) As RadioButton
     ''' <summary>
-    ''' Each radio-button array has bound 5, so it holds 6 buttons, indexes 0 to 5.
+    ''' Each radio-button array has bound 6: index 0 is unused and 1 to 6 hold the six buttons.
     ''' </summary>
-    Public cntRbn2(5) As RadioButton
-    Public cntRbn3(5) As RadioButton
+    Public cntRbn2(6) As RadioButton
+    Public cntRbn3(6) As RadioButton
 
     ''各項目キー入力状態
     '2006/03/13 Fkeyサイズ拡張

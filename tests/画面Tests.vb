@@ -92,6 +92,9 @@ Public Class 開始終了Tests
         AddHandler mfrm.Frm顧客範囲_Rbn2Chg, Sub(e) If CType(mfrm.cntRbn2(e), RadioButton).Checked Then intRbn = e
         mfrm.rbn2_2.Checked = True
         Assert.AreEqual(2, intRbn)
+        mfrm.rbn2_6.Checked = True
+        Assert.AreEqual(6, intRbn)
+        mfrm.rbn2_2.Checked = True
         Assert.AreEqual({Drawing.Color.Red, Drawing.Color.Black}, {mfrm.rbn2_2.ForeColor, mfrm.rbn2_6.ForeColor})
     End Sub
 
