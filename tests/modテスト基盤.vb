@@ -148,3 +148,21 @@ Public Class clsダイアログ応答
                End Sub
     End Function
 End Class
+
+'   画面を開くテストの共通: 後始末と、ダイアログへの応答の予約
+Public MustInherit Class clsテスト画面
+    Protected mfrm As mFrm顧客範囲
+    Protected mobj応答 As clsダイアログ応答
+
+    <TearDown()>
+    Public Sub 後始末()
+        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
+        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
+        mfrm = Nothing
+    End Sub
+
+    Protected Sub sub応答(ByVal ParamArray acts() As Action(Of Form))
+        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
+        mobj応答 = New clsダイアログ応答(acts)
+    End Sub
+End Class

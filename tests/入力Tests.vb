@@ -1,13 +1,7 @@
 '   範囲入力: 入力ボックスのチェックと整形、項目ごとの From/To の決まり
 <TestFixture()>
 Public Class 入力Tests
-    Private mfrm As mFrm顧客範囲
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     <Test()>
     Public Sub 入力ボックスはフォーカスで区切りを外し離れると整形する()
@@ -65,13 +59,7 @@ End Class
 
 <TestFixture()>
 Public Class 項目Tests
-    Private mfrm As mFrm顧客範囲
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     <Test()>
     Public Sub 分類部門得意先は名称を出し得意先は次のために残す()

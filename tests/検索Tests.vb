@@ -1,21 +1,12 @@
 '   Home・ダブルクリックの検索ダイアログとカレンダー、担当者変更
 <TestFixture()>
 Public Class 検索Tests
-    Private mfrm As mFrm顧客範囲
-    Private mobj応答 As clsダイアログ応答
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     Private Sub subHome(ByVal txt As TextBox, ByVal ParamArray acts() As Action(Of Form))
         txt.Focus()
         subイベント処理()
-        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
-        mobj応答 = New clsダイアログ応答(acts)
+        sub応答(acts)
         subキー(mfrm, Keys.Home)
     End Sub
 
@@ -116,8 +107,7 @@ Public Class 検索Tests
 
     '   Shift を押して F1 のボタン(スロット 13)
     Private Sub sub担当者変更(ByVal ParamArray acts() As Action(Of Form))
-        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
-        mobj応答 = New clsダイアログ応答(acts)
+        sub応答(acts)
         subキー(mfrm, Keys.ShiftKey)
         sub発生(mfrm.CntFP.btnF(1), "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         sub発生(mfrm.CntFP.btnF(1), "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
@@ -153,7 +143,7 @@ Public Class 検索Tests
         Dim strXml As String = IO.File.ReadAllText(strFile)
         Try
             IO.File.WriteAllText(strFile, strXml.Replace("<Xml担当者>1<", "<Xml担当者>9<"))
-            mobj応答 = New clsダイアログ応答(clsダイアログ応答.fnc選択(1))
+            sub応答(clsダイアログ応答.fnc選択(1))
             mfrm = fnc画面()
         Finally
             IO.File.WriteAllText(strFile, strXml)

@@ -1,13 +1,7 @@
 '   画面の開始と終了、F キー
 <TestFixture()>
 Public Class 画面Tests
-    Private mfrm As mFrm顧客範囲
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     <Test()>
     Public Sub 開始で項目と初期値と名称と年月度の日付が出る()
@@ -44,13 +38,7 @@ End Class
 '   開始と終了: 接続、チェック・ラジオ、呼び出し側へのイベント(issue 6)
 <TestFixture()>
 Public Class 開始終了Tests
-    Private mfrm As mFrm顧客範囲
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     <Test()>
     Public Sub 渡された接続は使って閉じず自分で開いた接続は閉じる()

@@ -1,15 +1,7 @@
 '   画面の中の結び付けと取り違え(issue 5)
 <TestFixture()>
 Public Class 結合Tests
-    Private mfrm As mFrm顧客範囲
-    Private mobj応答 As clsダイアログ応答
-
-    <TearDown()>
-    Public Sub 後始末()
-        If mobj応答 IsNot Nothing Then mobj応答.sub終了()
-        If mfrm IsNot Nothing AndAlso Not mfrm.IsDisposed Then mfrm.Close()
-        mfrm = Nothing
-    End Sub
+    Inherits clsテスト画面
 
     <Test()>
     Public Sub チェックボックスの変更はグループと番号で届く()
@@ -51,7 +43,7 @@ Public Class 結合Tests
         Dim str日付 As String = mfrm.txt日付From.Text
         mfrm.txt店舗From.Focus()
         subイベント処理()
-        mobj応答 = New clsダイアログ応答(Sub(frm)
+        sub応答(Sub(frm)
                                           intMaster = CType(frm, frmMASTER_GET.mfrmMASTER_GET).mintInMaster
                                           clsダイアログ応答.fnc選択(1000005)(frm)
                                       End Sub,
