@@ -7,6 +7,7 @@
 ' (category) and Cond2 (department), 241 postal codes whose first three digits lie in Cond1.
 '==========================================================================================
 Imports System.Data.OracleClient
+Imports System.Collections.Generic
 
 Namespace frmMASTER_GET
     Public Class mfrmMASTER_GET
@@ -82,12 +83,12 @@ Namespace frmMASTER_GET
             End If
             strSQL &= If(intSort = 1, " ORDER BY NM, CD", " ORDER BY CD")
 
-            Dim cmd As New OracleCommand(strSQL, mcnnMate)
             Dim aryBind() As Object = {":KAISYA", mintInKaisya, ":TENPO", mintIn処理店舗, ":C1_F", mlngInCond1_From, ":C1_T", mlngInCond1_To, ":C2_F", mlngInCond2_From, ":C2_T", mlngInCond2_To}
+            Dim lstBind As New List(Of Object)
             For i As Integer = 0 To aryBind.Length - 2 Step 2
-                If strSQL.Contains(CStr(aryBind(i))) Then cmd.Parameters.AddWithValue(CStr(aryBind(i)), aryBind(i + 1))
+                If strSQL.Contains(CStr(aryBind(i))) Then lstBind.AddRange({aryBind(i), aryBind(i + 1)})
             Next
-            Call New OracleDataAdapter(cmd).Fill(dtb一覧)
+            clsCommDB.fncSQL_Fill(mcnnMate, dtb一覧, strSQL, lstBind.ToArray())
 
             For Each drw As DataRow In dtb一覧.Rows
                 lst一覧.Items.Add(String.Format("{0,14}  {1}", drw("CD"), drw("NM")))
