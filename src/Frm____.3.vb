@@ -75,10 +75,12 @@ Partial Public Class mFrm顧客範囲
 			End If
 			
 			' Age copies From to To straight from the copy setting on every LostFocus, without the
-			' Enter flag the store and customer fields use; "0" is never copied.
+			' Enter flag the store and customer fields use; "0" is never copied. A typed age is
+			' turned into birth dates again after the copy, so the range follows the new To.
 			If txt年齢From.Text = "0" Then
 			ElseIf gudt項目Data(9).mintCopyFlag = 1 Then 
 				txt年齢To.Text = txt年齢From.Text
+				If mblnERR_On = False Then Call sub生年月日の取得()
 			End If
 			
 			mblnFromTo = False
@@ -472,9 +474,9 @@ Partial Public Class mFrm顧客範囲
 				txt得意先To.Text = txt得意先From.Text
 				lbl得意先NmTo.Text = lbl得意先NmFrom.Text
 			End If
-			
-			mblnFromTo = False
 		End If
+		
+		mblnFromTo = False
 		
 		mblnChk_Cancel = False
 		If txt得意先From.NnsErrValue = True Then mblnChk_Cancel = True
@@ -506,9 +508,8 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt得意先To.Text = vbNullString Then
-				' The name label is not refreshed when the default is filled in.
 				txt得意先To.Text = gudt項目Data(7).mlngInitTo
-				
+				lbl得意先NmTo.Text = fnckmf_Nm_Get(CLng(txt得意先To.Text))
 				mblnERR_On = True
 				
 			Else

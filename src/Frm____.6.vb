@@ -306,9 +306,9 @@ Partial Public Class mFrm顧客範囲
         If mblnChk_Cancel = True Or txt郵便From.NnsErrValue = True Then
         Else
             If txt郵便From.Text = Nothing Then
-                ' An empty From becomes "000-0000", the lowest code. The name label is left
-                ' unchanged on this path.
+                ' An empty From becomes "000-0000", the lowest code, and its name is looked up.
                 txt郵便From.Text = Format(0, "000-0000")
+                lbl郵便NmFrom.Text = Fnc郵便番号名称取得(0)
                 txt郵便From.Focus()
                 mblnERR_On = True
             Else
@@ -321,10 +321,10 @@ Partial Public Class mFrm顧客範囲
             If mblnFromTo = True Then
                 txt郵便To.Text = txt郵便From.Text
             End If
-            ' Cleared only inside the Else. When the checks are skipped, a pending copy stays
-            ' armed for the next From LostFocus.
-            mblnFromTo = False
         End If
+        ' Cleared even when the checks were skipped, so a pending copy never carries over to a
+        ' later visit.
+        mblnFromTo = False
 
         mblnChk_Cancel = False
         If txt郵便From.NnsErrValue = True Then
@@ -359,6 +359,7 @@ Partial Public Class mFrm顧客範囲
                 ' An empty To becomes "999-9999", the highest code, so an untouched pair
                 ' covers the full range.
                 txt郵便To.Text = Format(9999999, "000-0000")
+                lbl郵便NmTo.Text = Fnc郵便番号名称取得(9999999)
                 txt郵便To.Focus()
                 mblnERR_On = True
             Else

@@ -159,6 +159,7 @@ Partial Public Class mFrm顧客範囲
                 End Select
             End If
         End With
+        frmFormInstance.Dispose()
         frmFormInstance = Nothing
         Me.Refresh()
     End Sub
@@ -554,8 +555,9 @@ Partial Public Class mFrm顧客範囲
             End If
             cbo店舗From.DataSource = gdtbTenpo
             cbo店舗From.DisplayMember = "NM"
-            ' Both combos share one DataTable, so under the form's BindingContext they share one
-            ' position: picking a row in From moves To as well.
+            ' Both combos share one DataTable; To gets its own BindingContext so that each keeps
+            ' its own position and a pick in one does not move the other.
+            cbo店舗To.BindingContext = New BindingContext
             cbo店舗To.DataSource = gdtbTenpo
             cbo店舗To.DisplayMember = "NM"
         End If
@@ -568,6 +570,7 @@ Partial Public Class mFrm顧客範囲
             End If
             cbo分類From.DataSource = gdtbBunri
             cbo分類From.DisplayMember = "NM"
+            cbo分類To.BindingContext = New BindingContext
             cbo分類To.DataSource = gdtbBunri
             cbo分類To.DisplayMember = "NM"
         End If
@@ -579,6 +582,7 @@ Partial Public Class mFrm顧客範囲
             End If
             cbo部門From.DataSource = gdtbBumon
             cbo部門From.DisplayMember = "NM"
+            cbo部門To.BindingContext = New BindingContext
             cbo部門To.DataSource = gdtbBumon
             cbo部門To.DisplayMember = "NM"
         End If
@@ -590,6 +594,7 @@ Partial Public Class mFrm顧客範囲
             End If
             cbo得意先From.DataSource = gdtbKmf
             cbo得意先From.DisplayMember = "NM"
+            cbo得意先to.BindingContext = New BindingContext
             cbo得意先to.DataSource = gdtbKmf
             cbo得意先to.DisplayMember = "NM"
         End If
@@ -609,6 +614,7 @@ Partial Public Class mFrm顧客範囲
             End If
             cbo商品From.DataSource = gdtbSyohn
             cbo商品From.DisplayMember = "NM"
+            cbo商品To.BindingContext = New BindingContext
             cbo商品To.DataSource = gdtbSyohn
             cbo商品To.DisplayMember = "NM"
         End If
@@ -619,6 +625,7 @@ Partial Public Class mFrm顧客範囲
         If gudt項目Data(13).mintFlag = 2 Then
             cbo郵便From.DataSource = gdtbZipMF
             cbo郵便From.DisplayMember = "NM1"
+            cbo郵便To.BindingContext = New BindingContext
             cbo郵便To.DataSource = gdtbZipMF
             cbo郵便To.DisplayMember = "NM1"
         End If

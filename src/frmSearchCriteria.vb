@@ -9,6 +9,8 @@ Partial Public Class mFrm顧客範囲
     '   フォームクロース処理
 
     Private Sub mFrm顧客範囲_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        '閉じた後にフォーカスのあったボックスの LostFocus が来ても、解放したマスターは使わない
+        mblnChk_Cancel = True
         '共通終了処理
         gobjCommDB.psb共通終了()
 
@@ -40,16 +42,18 @@ Partial Public Class mFrm顧客範囲
         '   XMLファイルの読込(環境設定情報の設定)
         gstrAPL_PATH = Application.StartupPath
         gobjCommDB.mstrPATH = gstrAPL_PATH
-        ' If start-up or the connection fails, Exit Sub skips every remaining step of Load, so the
-        ' master objects get no connection and the screen is not set up.
+        ' If start-up or the connection fails, the form is closed as the message says, and Exit Sub
+        ' skips every remaining step of Load.
         If gobjCommDB.pfc共通開始(True) = False Then
             MsgBox("プログラム開始できませんでした。強制終了いたします。")
+            Me.Close()
             Exit Sub
         End If
         '   データベース接続
         If mcnnMate.State = ConnectionState.Closed Then
             If gobjCommDB.pfcDBOpen() = False Then
                 MsgBox("データベースに接続できませんでした。強制終了いたします。")
+                Me.Close()
                 Exit Sub
             End If
             ' The form keeps the connection gobjCommDB opened, so a later load of this form finds
@@ -260,6 +264,9 @@ Partial Public Class mFrm顧客範囲
     '   フォームがアクティブになったとき
     Private Sub Frm顧客範囲_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         Dim i As Integer
+
+        '   開始できずに Load で閉じた画面は設定しない
+        If Me.IsDisposed Then Exit Sub
 
         'コントロール配列にコントロールをセット
         cntTextBox(1) = txt店舗From

@@ -117,15 +117,16 @@ Partial Public Class mFrm顧客範囲
             End If
 
             ' Set only by Enter in the KeyDown handler. The name label is copied along with
-            ' the code.
+            ' the code, and the end date follows the copied month.
             If mblnFromTo = True Then
                 txt年月To.Text = txt年月From.Text
                 lbl年月NmTo.Text = lbl年月NmFrom.Text
+                Call subEYyyyMm_To_EDate()
             End If
-            ' The copy is one-shot. Clearing the flag here keeps a later LostFocus from
-            ' copying again without a new Enter.
-            mblnFromTo = False
         End If
+        ' The copy is one-shot. Clearing the flag here, even when the checks were skipped, keeps
+        ' a later LostFocus from copying again without a new Enter.
+        mblnFromTo = False
 
         mblnChk_Cancel = False
         If txt年月From.NnsErrValue = True Then mblnChk_Cancel = True
@@ -252,8 +253,8 @@ Partial Public Class mFrm顧客範囲
                 txt日付To.Text = txt日付From.Text
                 lbl日付NmTo.Text = lbl日付NmFrom.Text
             End If
-            mblnFromTo = False
         End If
+        mblnFromTo = False
 
         mblnChk_Cancel = False
         If txt日付From.NnsErrValue = True Then mblnChk_Cancel = True
@@ -370,8 +371,7 @@ Partial Public Class mFrm顧客範囲
                 lbl分類NmTo.Text = lbl分類NmFrom.Text
             End If
         End If
-        ' Unlike the other From handlers, this clears a pending copy even when the check is
-        ' skipped.
+        ' Cleared even when the check is skipped, so a pending copy never carries over.
         mblnFromTo = False
 
         mblnChk_Cancel = False
@@ -537,8 +537,8 @@ Partial Public Class mFrm顧客範囲
                 txt商品To.Text = txt商品From.Text
                 lbl商品NmTo.Text = lbl商品NmFrom.Text
             End If
-            mblnFromTo = False
         End If
+        mblnFromTo = False
 
         mblnChk_Cancel = False
         If txt商品From.NnsErrValue = True Then mblnChk_Cancel = True
@@ -556,6 +556,7 @@ Partial Public Class mFrm顧客範囲
             Call subgdtbSyohn_Nm_Get条件()  'ADD 2004/08/18 商品名称取得
             If txt商品To.Text = Nothing Then
                 txt商品To.Text() = gudt項目Data(6).mlngInitTo
+                lbl商品NmTo.Text() = fncSyohn_Nm_Get(CLng(txt商品To.Text))
                 mblnERR_On = True
             Else
                 lbl商品NmTo.Text() = fncSyohn_Nm_Get(CLng(txt商品To.Text))

@@ -250,8 +250,8 @@ Partial Public Class mFrm顧客範囲
             If mblnFromTo = True Then                   'コピー処理 TOへ
                 txt生年月日To.Text = txt生年月日From.Text
             End If
-            mblnFromTo = False
         End If
+        mblnFromTo = False
 
         ' mblnChk_Cancel is shared by every field's LostFocus. It is set here when this box holds
         ' an input error, so the next field's LostFocus skips its own processing and clears the

@@ -80,6 +80,9 @@ Public Class 項目Tests
         Next
         sub発生(mfrm.cbo店舗From, "OnSelectionChangeCommitted", EventArgs.Empty)
         Assert.AreEqual({"1", "本店", "1", "本店"}, {mfrm.txt店舗From.Text, mfrm.lbl店舗NmFrom.Text, mfrm.txt店舗To.Text, mfrm.lbl店舗NmTo.Text})
+        mfrm.cbo店舗To.SelectedIndex = 0
+        sub発生(mfrm.cbo店舗To, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Assert.AreEqual({"本店", "1", "3", "アウトレット店"}, {mfrm.cbo店舗From.Text, mfrm.txt店舗From.Text, mfrm.txt店舗To.Text, mfrm.lbl店舗NmTo.Text})
     End Sub
 
     <Test()>
@@ -118,7 +121,12 @@ Public Class 項目Tests
         mfrm = fnc画面()
         sub入力(mfrm, mfrm.txt誕生基準日From, "20240401")
         sub離れる(mfrm)
-        Assert.AreEqual({"1994/04/02", "2004/04/01"}, {mfrm.txt生年月日From.Text, mfrm.txt生年月日To.Text})
+        Assert.AreEqual({"2003/04/02", "2004/04/01"}, {mfrm.txt生年月日From.Text, mfrm.txt生年月日To.Text})
+        mfrm.txt年齢From.Focus()
+        subイベント処理()
+        mfrm.txt年齢From.Text = "40"
+        sub離れる(mfrm)
+        Assert.AreEqual({"40", "1983/04/02", "1984/04/01"}, {mfrm.txt年齢To.Text, mfrm.txt生年月日From.Text, mfrm.txt生年月日To.Text})
         sub入力(mfrm, mfrm.txt年齢To, "999")
         sub離れる(mfrm)
         Assert.AreEqual("0000/00/00", mfrm.txt生年月日From.Text)

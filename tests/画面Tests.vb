@@ -55,8 +55,29 @@ Public Class 開始終了Tests
         mfrm = fnc画面()
         cnn自前 = mfrm.mcnnMate
         Assert.AreEqual(ConnectionState.Open, cnn自前.State)
+        mfrm.txt郵便From.Focus()
+        subイベント処理()
+        mfrm.txt郵便From.Text = "1000005"
+        Dim lst例外 As New List(Of Exception)
+        Dim hdl As Threading.ThreadExceptionEventHandler = Sub(s, e) lst例外.Add(e.Exception)
+        AddHandler Application.ThreadException, hdl
         mfrm.Close()
+        subイベント処理()
+        RemoveHandler Application.ThreadException, hdl
         Assert.AreEqual(ConnectionState.Closed, cnn自前.State)
+        Assert.IsEmpty(lst例外)
+    End Sub
+
+    <Test()>
+    Public Sub データベースに繋がらなければメッセージを出して閉じる()
+        Dim intShownGo As Integer = 0
+        sub応答()
+        mfrm = fnc画面(Sub(f)
+                           IO.File.Delete(IO.Path.Combine(Application.StartupPath, "mate.db"))
+                           AddHandler f.Frm顧客範囲_ShownGo, Sub() intShownGo += 1
+                       End Sub)
+        Assert.AreEqual({1, 0}, {mobj応答.mlst履歴.Count, intShownGo})
+        Assert.IsTrue(mfrm.IsDisposed)
     End Sub
 
     <Test()>
