@@ -122,26 +122,26 @@ Partial Public Class mFrm顧客範囲
 
         If mode = 0 Then '表示/非表示フラグ
             '   初期表示時非表示
-            Fkey(3) = False
+            Fkey(C_F中止) = False
         Else
             '   入力中更新
-            Fkey(3) = True
+            Fkey(C_F中止) = True
         End If
 
         ' F5-F8 are enabled only while mbln有効(0) is False. The Fkey array needs at least nine
         ' elements.
         If mbln有効(0) = False Then '最初の１データのみ更新処理をできるようにする
 
-            Fkey(5) = True
-            Fkey(6) = True
-            Fkey(7) = True
-            Fkey(8) = True
+            Fkey(C_F印刷) = True
+            Fkey(C_F即印刷) = True
+            Fkey(C_FＰＤＦ) = True
+            Fkey(C_FＣＳＶ) = True
 
         Else
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(7) = False
-            Fkey(8) = False
+            Fkey(C_F印刷) = False
+            Fkey(C_F即印刷) = False
+            Fkey(C_FＰＤＦ) = False
+            Fkey(C_FＣＳＶ) = False
 
         End If
 
@@ -261,34 +261,34 @@ Partial Public Class mFrm顧客範囲
         ' From/To tags come in pairs that map to one item index, for example tags 7 and 8 map to
         ' item 4. A tag not listed leaves intKoumoku at 0, so gudt項目Data(0) decides.
         Select Case mintTag
-            Case 1, 2
-                intKoumoku = 1
-            Case 3, 4
-                intKoumoku = 2
+            Case C_店舗F, C_店舗T
+                intKoumoku = C_店舗
+            Case C_年月F, C_年月T
+                intKoumoku = C_年月
 
-            Case 5, 6
+            Case C_日付F, C_日付T
 
-                intKoumoku = 3
+                intKoumoku = C_日付
 
-            Case 7, 8
-                intKoumoku = 4
+            Case C_分類F, C_分類T
+                intKoumoku = C_分類
 
-            Case 9, 10
-                intKoumoku = 5
+            Case C_部門F, C_部門T
+                intKoumoku = C_部門
 
-            Case 11, 12
-                intKoumoku = 6
+            Case C_商品F, C_商品T
+                intKoumoku = C_商品
 
-            Case 13, 14
-                intKoumoku = 7
+            Case C_得意先F, C_得意先T
+                intKoumoku = C_得意先
 
-            Case 15, 16
-                intKoumoku = 8
+            Case C_誕生基準日F, C_誕生基準日T
+                intKoumoku = C_誕生基準日
 
-            Case 19, 20
-                intKoumoku = 10
+            Case C_生年月日F, C_生年月日T
+                intKoumoku = C_生年月日
             Case C_郵便F, C_郵便T
-                intKoumoku = 13
+                intKoumoku = C_郵便
         End Select
 
         ' Home does nothing unless the item's table entry names a lookup.
@@ -361,11 +361,11 @@ Partial Public Class mFrm顧客範囲
                     ' A mintFlag of 0 means the category item is not in use, so every category
                     ' from 0 to 999 is allowed. A mintToTxtFlag of 0 means only the From box is
                     ' used, so From is both bounds.
-                    If gudt項目Data(4).mintFlag = 0 Then
+                    If gudt項目Data(C_分類).mintFlag = 0 Then
                         .mlngInCond1_From = 0
                         .mlngInCond1_To = 999
                     Else
-                        If gudt項目Data(4).mintToTxtFlag = 0 Then
+                        If gudt項目Data(C_分類).mintToTxtFlag = 0 Then
                             .mlngInCond1_From = CType(txt分類From.Text, Integer)
                             .mlngInCond1_To = CType(txt分類From.Text, Integer) '一件のみ
                         Else
@@ -375,11 +375,11 @@ Partial Public Class mFrm顧客範囲
                     End If
 
                     ' Same rule for departments, where the open range is 0-9999.
-                    If gudt項目Data(5).mintFlag = 0 Then
+                    If gudt項目Data(C_部門).mintFlag = 0 Then
                         .mlngInCond2_From = 0
                         .mlngInCond2_To = 9999
                     Else
-                        If gudt項目Data(5).mintToTxtFlag = 0 Then
+                        If gudt項目Data(C_部門).mintToTxtFlag = 0 Then
                             .mlngInCond2_From = CType(txt部門From.Text, Integer)
                             .mlngInCond2_To = CType(txt部門From.Text, Integer) '一件のみ
                         Else
@@ -441,72 +441,72 @@ Partial Public Class mFrm顧客範囲
                     ' Results are written by tag, not by item index. Tags with no case here change
                     ' no box, and only mintHomeFlag is set.
                     Select Case mintTag
-                        Case 1
+                        Case C_店舗F
                             ' "####0" drops leading zeros but keeps at least one digit, so 0 shows
                             ' as "0".
                             txt店舗From.Text = Format(.mlngOutCD, "####0")
                             lbl店舗NmFrom.Text = .mstrOutNM
                             '全部複写
-                            If gudt項目Data(1).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
                                 txt店舗To.Text = txt店舗From.Text
                                 lbl店舗NmTo.Text = lbl店舗NmFrom.Text
                             End If
                             ' Focus moves on to the next control after a selection is filled in.
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 2
+                        Case C_店舗T
                             txt店舗To.Text = Format(.mlngOutCD, "####0")
                             lbl店舗NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 7
+                        Case C_分類F
                             txt分類From.Text = Format(.mlngOutCD, "####0")
                             lbl分類NmFrom.Text = .mstrOutNM
                             '全部複写
-                            If gudt項目Data(4).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_分類).mintCopyFlag = 1 Then
                                 txt分類To.Text = txt分類From.Text
                                 lbl分類NmTo.Text = lbl分類NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 8
+                        Case C_分類T
                             txt分類To.Text = Format(.mlngOutCD, "####0")
                             lbl分類NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 9
+                        Case C_部門F
                             txt部門From.Text = Format(.mlngOutCD, "####0")
                             lbl部門NmFrom.Text = .mstrOutNM
                             '全部複写
-                            If gudt項目Data(5).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_部門).mintCopyFlag = 1 Then
                                 txt部門To.Text = txt部門From.Text
                                 lbl部門NmTo.Text = lbl部門NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 10
+                        Case C_部門T
                             txt部門To.Text = Format(.mlngOutCD, "####0")
                             lbl部門NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 11
+                        Case C_商品F
                             ' Products and customers allow up to 14 digits.
                             txt商品From.Text = Format(.mlngOutCD, "#############0")
                             lbl商品NmFrom.Text = .mstrOutNM
                             '全部複製 2007/05/07
-                            If gudt項目Data(6).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_商品).mintCopyFlag = 1 Then
                                 txt商品To.Text = txt商品From.Text
                                 lbl商品NmTo.Text = lbl商品NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 12
+                        Case C_商品T
                             txt商品To.Text = Format(.mlngOutCD, "#############0")
                             lbl商品NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 13
+                        Case C_得意先F
                             txt得意先From.Text = Format(.mlngOutCD, "#############0")
                             lbl得意先NmFrom.Text = .mstrOutNM
                             '全部複製 2007/05/07
-                            If gudt項目Data(7).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
                                 txt得意先To.Text = txt得意先From.Text
                                 lbl得意先NmTo.Text = lbl得意先NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 14
+                        Case C_得意先T
                             txt得意先To.Text = Format(.mlngOutCD, "#############0")
                             lbl得意先NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -517,7 +517,7 @@ Partial Public Class mFrm顧客範囲
                             txt郵便From.Text = Format(.mlngOutCD, "000-0000")
                             lbl郵便NmFrom.Text = Fnc郵便番号名称取得(CInt(Replace(txt郵便From.Text, "-", "")))
                             '全部複製 2007/05/07
-                            If gudt項目Data(13).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_郵便).mintCopyFlag = 1 Then
                                 txt郵便To.Text = txt郵便From.Text
                                 lbl郵便NmTo.Text = lbl郵便NmFrom.Text
                             End If
@@ -552,10 +552,10 @@ Partial Public Class mFrm顧客範囲
         wk = False
 
         ' The function returns False, its default value, when the store item is not in use.
-        If gudt項目Data(1).mintFlag = 0 Then Exit Function      '掲示板使用対象＝店舗なら
+        If gudt項目Data(C_店舗).mintFlag = 0 Then Exit Function      '掲示板使用対象＝店舗なら
 
         '処理店舗from to 一致しない
-        If gintIni処理店舗 <> 99999 Or gudt項目Data(1).mintToTxtFlag = 0 Then
+        If gintIni処理店舗 <> 99999 Or gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
             wk = True
 
             gFrmMs_Get.mintIn処理店舗 = CType(txt店舗From.Text, Integer)        '処理値を設定
@@ -584,10 +584,10 @@ Partial Public Class mFrm顧客範囲
         Dim wk As Boolean
         wk = False
 
-        If gudt項目Data(1).mintFlag = 0 Then Exit Function      '掲示板使用対象＝店舗なら
+        If gudt項目Data(C_店舗).mintFlag = 0 Then Exit Function      '掲示板使用対象＝店舗なら
 
         '処理店舗from to 一致しない
-        If gintIni処理店舗 <> 99999 Or gudt項目Data(1).mintToTxtFlag = 0 Then
+        If gintIni処理店舗 <> 99999 Or gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
             wk = True
 
             gFrmMs_Get.mintIn処理店舗 = CType(txt店舗From.Text, Integer)        '処理値を設定

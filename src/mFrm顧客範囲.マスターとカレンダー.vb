@@ -52,9 +52,9 @@ Partial Public Class mFrm顧客範囲
             ' mintTag names the field that opened the calendar. The popup goes 28 pixels below
             ' that item's row, offset by C_Left_B for a From field and C_Left_E for a To field.
             Select Case mintTag
-                Case 3
-                    .Top = gudt項目Data(2).mintPosY + 28
-                    .Left = gudt項目Data(2).mintPosX + C_Left_B
+                Case C_年月F
+                    .Top = gudt項目Data(C_年月).mintPosY + 28
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_B
                     ' Month text "2008/06" becomes 200806 * 100 + 1 = 20080601, shown as
                     ' "2008/06/01", so the calendar opens on the first day of that month.
                     If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
@@ -65,18 +65,18 @@ Partial Public Class mFrm顧客範囲
                         .mclMCalender1.SelectionEnd() = Format(Int(gintSTART_Date), "0000/00/00")
                     End If
                     .Text = "年月の選択"
-                Case 4
-                    .Top = gudt項目Data(2).mintPosY + 28
-                    .Left = gudt項目Data(2).mintPosX + C_Left_E
+                Case C_年月T
+                    .Top = gudt項目Data(C_年月).mintPosY + 28
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_E
                     If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(Int(gintSTART_Date), "0000/00/00")
                     End If
                     .Text = "年月の選択"
-                Case 5
-                    .Top = gudt項目Data(3).mintPosY + 28
-                    .Left = gudt項目Data(3).mintPosX + C_Left_B
+                Case C_日付F
+                    .Top = gudt項目Data(C_日付).mintPosY + 28
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_B
                     ' Date fields take the full eight digits: "2008/06/15" becomes 20080615 and is
                     ' formatted back as "2008/06/15".
                     If IsDate(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")) = True Then
@@ -86,18 +86,18 @@ Partial Public Class mFrm顧客範囲
                     End If
 
                     .Text = "年月日の選択"
-                Case 6
-                    .Top = gudt項目Data(3).mintPosY + 28
-                    .Left = gudt項目Data(3).mintPosX + C_Left_E
+                Case C_日付T
+                    .Top = gudt項目Data(C_日付).mintPosY + 28
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_E
                     If IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月日の選択"
-                Case 15
-                    .Top = gudt項目Data(8).mintPosY + 28
-                    .Left = gudt項目Data(8).mintPosX + C_Left_B
+                Case C_誕生基準日F
+                    .Top = gudt項目Data(C_誕生基準日).mintPosY + 28
+                    .Left = gudt項目Data(C_誕生基準日).mintPosX + C_Left_B
                     If IsDate(Format(CInt(Replace(txt誕生基準日From.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt誕生基準日From.Text, "/", "")), "0000/00/00"))
                     Else
@@ -105,18 +105,18 @@ Partial Public Class mFrm顧客範囲
                     End If
                     .Text = "年月日の選択"
 
-                Case 19
-                    .Top = gudt項目Data(10).mintPosY + 28
-                    .Left = gudt項目Data(10).mintPosX + C_Left_B
+                Case C_生年月日F
+                    .Top = gudt項目Data(C_生年月日).mintPosY + 28
+                    .Left = gudt項目Data(C_生年月日).mintPosX + C_Left_B
                     If IsDate(Format(CInt(Replace(txt生年月日From.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt生年月日From.Text, "/", "")), "0000/00/00"))
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月日の選択"
-                Case 20
-                    .Top = gudt項目Data(10).mintPosY + 28
-                    .Left = gudt項目Data(10).mintPosX + C_Left_E
+                Case C_生年月日T
+                    .Top = gudt項目Data(C_生年月日).mintPosY + 28
+                    .Left = gudt項目Data(C_生年月日).mintPosX + C_Left_E
                     If IsDate(Format(CInt(Replace(txt生年月日To.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt生年月日To.Text, "/", "")), "0000/00/00"))
                     Else
@@ -131,28 +131,28 @@ Partial Public Class mFrm顧客範囲
                 mclMCalender_Get(.mdtmOutDate)  'まず集計日を先にセット
             Else
                 Select Case mintTag
-                    Case 3
+                    Case C_年月F
                         ' On cancel, moving forward and then back through the tab order returns
                         ' focus to the field that opened the calendar.
                         SelectNextControl(txt年月From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 4
+                    Case C_年月T
                         SelectNextControl(txt年月To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 5
+                    Case C_日付F
                         SelectNextControl(txt日付From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 6
+                    Case C_日付T
                         txt日付To.Focus()
                         SelectNextControl(txt日付To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 15
+                    Case C_誕生基準日F
                         SelectNextControl(txt誕生基準日From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 19
+                    Case C_生年月日F
                         SelectNextControl(txt生年月日From, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
-                    Case 20
+                    Case C_生年月日T
                         txt生年月日To.Focus()
                         SelectNextControl(txt生年月日To, True, True, True, True)
                         SelectNextControl(ActiveControl, False, True, True, True)
@@ -170,7 +170,7 @@ Partial Public Class mFrm顧客範囲
 
         Select Case mintTag
 
-            Case 3
+            Case C_年月F
                 ' The picked date is reduced to year and month, e.g. June 2008 gives 200806, shown
                 ' as "2008/06".
                 IntYyyyMM = CInt(Format(dtmOutdate, "yyyyMM"))
@@ -180,36 +180,36 @@ Partial Public Class mFrm顧客範囲
                 subSYyyyMm_To_SDate()
 
                 ' When item 2 has no separate To entry, the To month follows the From month.
-                If gudt項目Data(2).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                     txt年月To.Text = txt年月From.Text
                     subEYyyyMm_To_EDate()
                 End If
                 txt年月From.Focus()
                 ' After a date is picked, focus moves on to the next control in tab order.
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 4
+            Case C_年月T
                 IntYyyyMM = CInt(Format(dtmOutdate, "yyyyMM"))
                 txt年月To.Text = Format(IntYyyyMM, "0000/00")
                 subEYyyyMm_To_EDate()
                 txt年月To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 5
+            Case C_日付F
                 txt日付From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt日付From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 6
+            Case C_日付T
                 txt日付To.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt日付To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 15
+            Case C_誕生基準日F
                 txt誕生基準日From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt誕生基準日From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 19
+            Case C_生年月日F
                 txt生年月日From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt生年月日From.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
-            Case 20
+            Case C_生年月日T
                 txt生年月日To.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt生年月日To.Focus()
                 SelectNextControl(ActiveControl, True, True, True, True)
@@ -390,12 +390,12 @@ Partial Public Class mFrm顧客範囲
 
         intTenpo = gFrmMs_Get.mintIn処理店舗
         ' When item 4 is not in use, 0 to 9999 passes every category code to the query.
-        If gudt項目Data(4).mintFlag = 0 Then
+        If gudt項目Data(C_分類).mintFlag = 0 Then
             intBunri_From = 0
             intBunri_To = 9999
         Else
             ' With no To entry, the From code is used for both ends, so only one category matches.
-            If gudt項目Data(4).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_分類).mintToTxtFlag = 0 Then
                 intBunri_From = CType(txt分類From.Text, Integer)
                 intBunri_To = CType(txt分類From.Text, Integer)
             Else
@@ -405,11 +405,11 @@ Partial Public Class mFrm顧客範囲
         End If
 
         ' Department range follows the same rules as the category range above.
-        If gudt項目Data(5).mintFlag = 0 Then
+        If gudt項目Data(C_部門).mintFlag = 0 Then
             intBumon_From = 0
             intBumon_To = 9999
         Else
-            If gudt項目Data(5).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_部門).mintToTxtFlag = 0 Then
                 intBumon_From = CType(txt部門From.Text, Integer)
                 intBumon_To = CType(txt部門From.Text, Integer)
             Else
@@ -548,7 +548,7 @@ Partial Public Class mFrm顧客範囲
 
         ' Store, category and department lists are bound only when their item flag is 1; customer,
         ' product and postal lists are bound only when it is 2.
-        If gudt項目Data(1).mintFlag = 1 Then
+        If gudt項目Data(C_店舗).mintFlag = 1 Then
             '店舗コンボボックスに設定
             If gintDispSort_03 = 1 Then
                 Call SubCboBox_Sort(gdtbTenpo)
@@ -562,7 +562,7 @@ Partial Public Class mFrm顧客範囲
             cbo店舗To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
 
             '分類コンボボックスに設定
             If gintDispSort_06 = 1 Then
@@ -575,7 +575,7 @@ Partial Public Class mFrm顧客範囲
             cbo分類To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             '部門コンボボックスに設定
             If gintDispSort_05 = 1 Then
                 Call SubCboBox_Sort(gdtbBumon)
@@ -587,7 +587,7 @@ Partial Public Class mFrm顧客範囲
             cbo部門To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(7).mintFlag = 2 Then
+        If gudt項目Data(C_得意先).mintFlag = 2 Then
             '得意先コンボボックスに設定
             If gintDispSort_22 = 1 Then
                 Call SubCboBox_Sort(gdtbKmf)
@@ -607,7 +607,7 @@ Partial Public Class mFrm顧客範囲
 
     '商品コンボボックスに設定
     Private Sub subGdtbSyohn_To_cbo商品()
-        If gudt項目Data(6).mintFlag = 2 Then
+        If gudt項目Data(C_商品).mintFlag = 2 Then
             '商品コンボボックスに設定
             If gintDispSort_10 = 1 Then
                 Call SubCboBox_Sort(gdtbSyohn)
@@ -622,7 +622,7 @@ Partial Public Class mFrm顧客範囲
 
     '郵便コンボボックスに設定
     Private Sub subGdtbZipMF_To_cbo郵便()
-        If gudt項目Data(13).mintFlag = 2 Then
+        If gudt項目Data(C_郵便).mintFlag = 2 Then
             cbo郵便From.DataSource = gdtbZipMF
             cbo郵便From.DisplayMember = "NM1"
             cbo郵便To.BindingContext = New BindingContext
@@ -678,36 +678,36 @@ Partial Public Class mFrm顧客範囲
 
         'メモの設定
         Select Case intMemoSet
-            Case 1, 2
-                lblMemo1.Text = gudt項目Data(1).mstrMemo1
-            Case 3, 4
-                lblMemo1.Text = gudt項目Data(2).mstrMemo1
-            Case 5, 6
-                lblMemo1.Text = gudt項目Data(3).mstrMemo1
-            Case 7, 8
-                lblMemo1.Text = gudt項目Data(4).mstrMemo1
-            Case 9, 10
-                lblMemo1.Text = gudt項目Data(5).mstrMemo1
-            Case 11, 12
-                lblMemo1.Text = gudt項目Data(6).mstrMemo1
-            Case 13, 14
-                lblMemo1.Text = gudt項目Data(7).mstrMemo1
-            Case 15, 16
-                lblMemo1.Text = gudt項目Data(8).mstrMemo1
-            Case 17, 18
-                lblMemo1.Text = gudt項目Data(9).mstrMemo1
-            Case 19, 20
-                lblMemo1.Text = gudt項目Data(10).mstrMemo1
-            Case 21, 22
-                lblMemo1.Text = gudt項目Data(11).mstrMemo1
-            Case 23, 24
-                lblMemo1.Text = gudt項目Data(12).mstrMemo1
-            Case 27, 28
-                lblMemo1.Text = gudt項目Data(14).mstrMemo1
-            Case 25, 26
-                lblMemo1.Text = gudt項目Data(13).mstrMemo1
-            Case 29, 30
-                lblMemo1.Text = gudt項目Data(15).mstrMemo1
+            Case C_店舗F, C_店舗T
+                lblMemo1.Text = gudt項目Data(C_店舗).mstrMemo1
+            Case C_年月F, C_年月T
+                lblMemo1.Text = gudt項目Data(C_年月).mstrMemo1
+            Case C_日付F, C_日付T
+                lblMemo1.Text = gudt項目Data(C_日付).mstrMemo1
+            Case C_分類F, C_分類T
+                lblMemo1.Text = gudt項目Data(C_分類).mstrMemo1
+            Case C_部門F, C_部門T
+                lblMemo1.Text = gudt項目Data(C_部門).mstrMemo1
+            Case C_商品F, C_商品T
+                lblMemo1.Text = gudt項目Data(C_商品).mstrMemo1
+            Case C_得意先F, C_得意先T
+                lblMemo1.Text = gudt項目Data(C_得意先).mstrMemo1
+            Case C_誕生基準日F, C_誕生基準日T
+                lblMemo1.Text = gudt項目Data(C_誕生基準日).mstrMemo1
+            Case C_年齢F, C_年齢T
+                lblMemo1.Text = gudt項目Data(C_年齢).mstrMemo1
+            Case C_生年月日F, C_生年月日T
+                lblMemo1.Text = gudt項目Data(C_生年月日).mstrMemo1
+            Case C_地区F, C_地区T
+                lblMemo1.Text = gudt項目Data(C_地区).mstrMemo1
+            Case C_ランクF, C_ランクT
+                lblMemo1.Text = gudt項目Data(C_ランク).mstrMemo1
+            Case C_順位F, C_順位T
+                lblMemo1.Text = gudt項目Data(C_順位).mstrMemo1
+            Case C_郵便F, C_郵便T
+                lblMemo1.Text = gudt項目Data(C_郵便).mstrMemo1
+            Case C_金額F, C_金額T
+                lblMemo1.Text = gudt項目Data(C_金額).mstrMemo1
         End Select
 
     End Sub
@@ -723,7 +723,7 @@ Partial Public Class mFrm顧客範囲
         Else
             '今回NAME欄に何も入力されていないでFOCUS移動した場合
             If txtランクFrom.Text = "" Then
-                txtランクFrom.Text = gudt項目Data(12).mlngInitFrom
+                txtランクFrom.Text = gudt項目Data(C_ランク).mlngInitFrom
                 mblnERR_On = True
             End If
 
@@ -732,7 +732,7 @@ Partial Public Class mFrm顧客範囲
                 '最小は０とする
             Else
                 ' Other values are copied to the To field only when item 12 asks for it.
-                If gudt項目Data(12).mintCopyFlag = 1 Then
+                If gudt項目Data(C_ランク).mintCopyFlag = 1 Then
                     txtランクto.Text = txtランクFrom.Text
                 End If
             End If

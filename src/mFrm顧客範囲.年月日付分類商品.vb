@@ -11,7 +11,7 @@ Partial Public Class mFrm顧客範囲
         If Not (mblnChk_Cancel Or txtランクto.NnsErrValue) Then
 
             If txtランクto.Text = Nothing Then
-                txtランクto.Text() = gudt項目Data(12).mlngInitTo
+                txtランクto.Text() = gudt項目Data(C_ランク).mlngInitTo
                 ' Filling in a default counts as an error for the function-key handling in
                 ' CntFP_cntFkey_Mouse, even though the field now holds a usable value.
                 mblnERR_On = True
@@ -55,7 +55,7 @@ Partial Public Class mFrm顧客範囲
             mblnChk_Cancel = False
             mblnFButton_On = False    'ファンクションボタン用Flagを初期化する
             NnsTextBox.NnsTextBox.NnsExitCheckSh = True
-        ElseIf intI = 1 Or intI = 3 Or intI = 13 Then
+        ElseIf intI = C_F終了 Or intI = C_F中止 Or intI = C_F担当 Then
             ' This is reached through the NnsTextBox type, so it applies to every NnsTextBox,
             ' not only the ones on this form.
             NnsTextBox.NnsTextBox.NnsExitCheckSh = False
@@ -67,13 +67,13 @@ Partial Public Class mFrm顧客範囲
 
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1
+            Case C_F終了
                 '閉じる
                 RaiseEvent Frm顧客範囲_Out(e)
-            Case 3
+            Case C_F中止
                 '画面初期化
                 Call sub画面初期化()
-            Case 13
+            Case C_F担当
                 'F6
                 mblnChk_Cancel = True   'F6はチェックしない
                 '検索処理へ
@@ -111,7 +111,7 @@ Partial Public Class mFrm顧客範囲
             Call subSYyyyMm_To_SDate()
             ' When mintToTxtFlag is 0, To always follows From on leaving this field, without
             ' Enter being pressed.
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 txt年月To.Text = txt年月From.Text
                 Call subEYyyyMm_To_EDate()
             End If
@@ -134,7 +134,7 @@ Partial Public Class mFrm顧客範囲
 
     Private Sub txt年月From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt年月From.KeyDown
 
-        If gudt項目Data(2).mintCopyFlag = 1 Then
+        If gudt項目Data(C_年月).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 ' An empty From never arms the copy. The default is filled in by LostFocus
                 ' instead.
@@ -192,8 +192,8 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub lbl年月_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl年月.MouseClick
-        If gudt項目Data(2).mintToTxtFlag <> 1 Then
-            ActiveControl.Tag = 3
+        If gudt項目Data(C_年月).mintToTxtFlag <> 1 Then
+            ActiveControl.Tag = C_年月F
             Call subタグ処理()
         End If
     End Sub
@@ -261,7 +261,7 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub txt日付From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt日付From.KeyDown
-        If gudt項目Data(3).mintCopyFlag = 1 Then
+        If gudt項目Data(C_日付).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt日付From.Text = Nothing Then Exit Sub
                 ' The digits are formatted back to yyyy/mm/dd so IsDate can reject a day that
@@ -312,8 +312,8 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub lbl日付_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl日付.MouseClick
-        If gudt項目Data(3).mintToTxtFlag <> 1 Then
-            ActiveControl.Tag = 5
+        If gudt項目Data(C_日付).mintToTxtFlag <> 1 Then
+            ActiveControl.Tag = C_日付F
             Call subタグ処理()
         End If
     End Sub
@@ -337,7 +337,7 @@ Partial Public Class mFrm顧客範囲
         Dim strNm As String = ""
 
         ' Returns an empty string when the lookup is switched off or the code has no row.
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
             strKey(0) = intCd
             ' Rows.Find needs a primary key on gdtbBunri. Without one it throws
             ' MissingPrimaryKeyException.
@@ -360,7 +360,7 @@ Partial Public Class mFrm顧客範囲
         If Not (mblnChk_Cancel Or txt分類From.NnsErrValue) Then
 
             If txt分類From.Text = Nothing Then
-                txt分類From.Text() = gudt項目Data(4).mlngInitFrom
+                txt分類From.Text() = gudt項目Data(C_分類).mlngInitFrom
                 lbl分類NmFrom.Text() = fncBunri_Nm_Get(CInt(txt分類From.Text))
                 mblnERR_On = True
             Else
@@ -388,7 +388,7 @@ Partial Public Class mFrm顧客範囲
         If Not (mblnChk_Cancel Or txt分類To.NnsErrValue) Then
 
             If txt分類To.Text = Nothing Then
-                txt分類To.Text() = gudt項目Data(4).mlngInitTo
+                txt分類To.Text() = gudt項目Data(C_分類).mlngInitTo
 
                 lbl分類NmTo.Text() = fncBunri_Nm_Get(CInt(txt分類To.Text))
 
@@ -418,7 +418,7 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub txt分類From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt分類From.KeyDown
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_分類).mintCopyFlag = 1 Then
             ' Keys.Return has the same value as Keys.Enter. Home also arms the copy for this
             ' field.
             If e.KeyCode = Keys.Return Or e.KeyCode = Keys.Home Then
@@ -434,7 +434,7 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub lbl分類_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl分類.MouseClick
-        If gudt項目Data(4).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_分類).mintToTxtFlag <> 1 Then
             Call subタグ処理()
         End If
     End Sub
@@ -442,23 +442,23 @@ Partial Public Class mFrm顧客範囲
     Private Sub cbo分類From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDown
         ' The combo is widened while its list is open and shrunk back to a 20 x 20 button when
         ' it closes. From uses the C_Left_A/B offsets and To uses C_Left_D/E.
-        cbo分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
+        cbo分類From.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_A, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
         cbo分類From.MaxDropDownItems = 10 'ADD 2004/06/15
     End Sub
 
     Private Sub cbo分類From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類From.DropDownClosed
-        cbo分類From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, 20, 20) 'ADD 2004/06/15
+        cbo分類From.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_B, gudt項目Data(C_分類).mintPosY, 20, 20) 'ADD 2004/06/15
         cbo分類From.Refresh() 'ADD 2004/06/17
         txt分類To.Focus()
     End Sub
 
     Private Sub cbo分類To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDown
-        cbo分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_D, gudt項目Data(C_分類).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
         cbo分類To.MaxDropDownItems = 10 'ADD 2004/06/15
     End Sub
 
     Private Sub cbo分類To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo分類To.DropDownClosed
-        cbo分類To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, 20, 20) 'ADD 2004/06/15
+        cbo分類To.SetBounds(gudt項目Data(C_分類).mintPosX + C_Left_E, gudt項目Data(C_分類).mintPosY, 20, 20) 'ADD 2004/06/15
         cbo分類To.Refresh() 'ADD 2004/06/17
         cbo分類To.Focus()
         ' After the list closes, focus moves on to the next tab stop and wraps at the end.
@@ -477,7 +477,7 @@ Partial Public Class mFrm顧客範囲
         lbl分類NmFrom.Text = CStr(drwBunri("NM"))
         ' A list selection copies into To at once when the copy flag is on. No Enter is
         ' needed.
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_分類).mintCopyFlag = 1 Then
             txt分類To.Text() = txt分類From.Text()
             lbl分類NmTo.Text() = lbl分類NmFrom.Text()
         End If
@@ -503,7 +503,7 @@ Partial Public Class mFrm顧客範囲
         Dim strKey(0) As Object
         Dim strNm As String = ""
 
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_商品).mintFlag = 1 Then
             strKey(0) = intCd
             ' Needs a primary key on gdtbSyohn. The key value is passed as a Long.
             drwSyohn = gdtbSyohn.Rows.Find(strKey)
@@ -526,7 +526,7 @@ Partial Public Class mFrm顧客範囲
 
             Call subgdtbSyohn_Nm_Get条件()  'ADD 2004/08/18 商品名称取得
             If txt商品From.Text = Nothing Then
-                txt商品From.Text() = gudt項目Data(6).mlngInitFrom
+                txt商品From.Text() = gudt項目Data(C_商品).mlngInitFrom
                 lbl商品NmFrom.Text() = fncSyohn_Nm_Get(CLng(txt商品From.Text))
                 mblnERR_On = True
             Else
@@ -555,7 +555,7 @@ Partial Public Class mFrm顧客範囲
 
             Call subgdtbSyohn_Nm_Get条件()  'ADD 2004/08/18 商品名称取得
             If txt商品To.Text = Nothing Then
-                txt商品To.Text() = gudt項目Data(6).mlngInitTo
+                txt商品To.Text() = gudt項目Data(C_商品).mlngInitTo
                 lbl商品NmTo.Text() = fncSyohn_Nm_Get(CLng(txt商品To.Text))
                 mblnERR_On = True
             Else
@@ -585,7 +585,7 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub txt商品From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt商品From.KeyDown
-        If gudt項目Data(6).mintCopyFlag = 1 Then
+        If gudt項目Data(C_商品).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt商品From.Text = Nothing Then Exit Sub
 
@@ -597,7 +597,7 @@ Partial Public Class mFrm顧客範囲
     End Sub
 
     Private Sub lbl商品_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl商品.MouseClick
-        If gudt項目Data(6).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_商品).mintToTxtFlag <> 1 Then
             Call subタグ処理()
         End If
     End Sub
@@ -605,12 +605,12 @@ Partial Public Class mFrm顧客範囲
     Private Sub cbo商品From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品From.DropDown
         Call subgdtbSyohn_Nm_Get条件()  'ADD 2004/08/18 商品名称取得
         Call subGdtbSyohn_To_cbo商品()
-        cbo商品From.SetBounds(gudt項目Data(6).mintPosX + C_Left_A, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
+        cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_A, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
         cbo商品From.MaxDropDownItems = 10 'ADD 2004/06/15
     End Sub
 
     Private Sub cbo商品From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品From.DropDownClosed
-        cbo商品From.SetBounds(gudt項目Data(6).mintPosX + C_Left_B, gudt項目Data(6).mintPosY, 20, 20) 'ADD 2004/06/15
+        cbo商品From.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_B, gudt項目Data(C_商品).mintPosY, 20, 20) 'ADD 2004/06/15
         cbo商品From.Refresh() 'ADD 2004/06/17
         txt商品To.Focus()
     End Sub
@@ -618,12 +618,12 @@ Partial Public Class mFrm顧客範囲
     Private Sub cbo商品To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDown
         Call subgdtbSyohn_Nm_Get条件()  'ADD 2004/08/18 商品名称取得
         Call subGdtbSyohn_To_cbo商品()
-        cbo商品To.SetBounds(gudt項目Data(6).mintPosX + C_Left_D, gudt項目Data(6).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_D, gudt項目Data(C_商品).mintPosY, C_ComboBoxWidth, 20) 'ADD 2004/06/15
         cbo商品To.MaxDropDownItems = 10 'ADD 2004/06/15
     End Sub
 
     Private Sub cbo商品To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo商品To.DropDownClosed
-        cbo商品To.SetBounds(gudt項目Data(6).mintPosX + C_Left_E, gudt項目Data(6).mintPosY, 20, 20) 'ADD 2004/06/15
+        cbo商品To.SetBounds(gudt項目Data(C_商品).mintPosX + C_Left_E, gudt項目Data(C_商品).mintPosY, 20, 20) 'ADD 2004/06/15
         cbo商品To.Refresh() 'ADD 2004/06/17
         ' Focus is set on the To text box first, so the next tab stop is counted from there.
         txt商品To.Focus()
@@ -638,7 +638,7 @@ Partial Public Class mFrm顧客範囲
         ' Same pattern as the category code, allowing up to 17 digits without separators.
         txt商品From.Text() = Format(CLng(drwSyohn("CD")), "################0")
         lbl商品NmFrom.Text = CStr(drwSyohn("NM"))
-        If gudt項目Data(6).mintCopyFlag = 1 Then
+        If gudt項目Data(C_商品).mintCopyFlag = 1 Then
             txt商品To.Text() = txt商品From.Text()
             lbl商品NmTo.Text() = lbl商品NmFrom.Text()
         End If
@@ -661,13 +661,13 @@ Partial Public Class mFrm顧客範囲
         If Not (mblnChk_Cancel Or txt地区From.NnsErrValue) Then
 
             If txt地区From.Text = Nothing Then
-                txt地区From.Text() = gudt項目Data(11).mlngInitFrom
+                txt地区From.Text() = gudt項目Data(C_地区).mlngInitFrom
                 mblnERR_On = True
             End If
             ' A 0 leaves To as it is. Any other value is copied into To on leaving the field
             ' when the copy flag is on, without Enter being pressed.
             If txt地区From.Text = "0" Then
-            ElseIf gudt項目Data(11).mintCopyFlag = 1 Then
+            ElseIf gudt項目Data(C_地区).mintCopyFlag = 1 Then
                 txt地区To.Text = txt地区From.Text
             End If
             ' Clears any copy request left pending by another field.

@@ -22,7 +22,7 @@ Partial Public Class mFrm顧客範囲
 			'未入力（デフォルト値MINを表示）
 			If txt地区To.Text = vbNullString Then
 				' An empty box gets the item's default To value and is marked as an error.
-				txt地区To.Text = gudt項目Data(11).mlngInitTo
+				txt地区To.Text = gudt項目Data(C_地区).mlngInitTo
 				mblnERR_On = True
 			End If
 			
@@ -65,7 +65,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力
 			If txt年齢From.Text = vbNullString Then
-				txt年齢From.Text = gudt項目Data(9).mlngInitFrom
+				txt年齢From.Text = gudt項目Data(C_年齢).mlngInitFrom
 				mblnERR_On = True
 				
 				'入力ok
@@ -78,7 +78,7 @@ Partial Public Class mFrm顧客範囲
 			' Enter flag the store and customer fields use; "0" is never copied. A typed age is
 			' turned into birth dates again after the copy, so the range follows the new To.
 			If txt年齢From.Text = "0" Then
-			ElseIf gudt項目Data(9).mintCopyFlag = 1 Then 
+			ElseIf gudt項目Data(C_年齢).mintCopyFlag = 1 Then 
 				txt年齢To.Text = txt年齢From.Text
 				If mblnERR_On = False Then Call sub生年月日の取得()
 			End If
@@ -105,7 +105,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt年齢To.Text = vbNullString Then
-				txt年齢To.Text = gudt項目Data(9).mlngInitTo
+				txt年齢To.Text = gudt項目Data(C_年齢).mlngInitTo
 				mblnERR_On = True
 			Else
 				'生年月日の取得
@@ -175,7 +175,7 @@ Partial Public Class mFrm顧客範囲
 		
 		fncTenpo_Nm_Get = ""
 		
-		If gudt項目Data(1).mintFlag <> 1 Then Exit Function
+		If gudt項目Data(C_店舗).mintFlag <> 1 Then Exit Function
 		
 		ary(0) = intCd
 		drw店舗 = gdtbTenpo.Rows.Find(ary)
@@ -210,7 +210,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt店舗From.Text = vbNullString Then
-				txt店舗From.Text = gudt項目Data(1).mlngInitFrom
+				txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
 				lbl店舗NmFrom.Text = fncTenpo_Nm_Get(CInt(txt店舗From.Text))
 				mblnERR_On = True
 				
@@ -260,7 +260,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt店舗To.Text = vbNullString Then
-				txt店舗To.Text = gudt項目Data(1).mlngInitTo
+				txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
 				lbl店舗NmTo.Text = fncTenpo_Nm_Get(CInt(txt店舗To.Text))
 				' Unlike the other To boxes, focus is kept here after the default is filled in.
 				txt店舗To.Focus()
@@ -299,7 +299,7 @@ Partial Public Class mFrm顧客範囲
 		
 		
 		'コピー区分（項目定義の：初期値設定 「0」:標準、「1」:Fromからコピー 「2」:ToからFromへコピー）0 : 標準
-		If gudt項目Data(1).mintCopyFlag = 1 Then
+		If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
 			
 			'エンターキーを押下
 			If e.KeyCode = System.Windows.Forms.Keys.Enter Then
@@ -319,7 +319,7 @@ Partial Public Class mFrm顧客範囲
 	Private Sub lbl店舗_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl店舗.MouseClick
 		
 		' When the item's ToTxt flag is 1 the label does nothing on click.
-		If gudt項目Data(1).mintToTxtFlag = 1 Then Exit Sub
+		If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then Exit Sub
 		
 		Call subタグ処理()
 		
@@ -329,14 +329,14 @@ Partial Public Class mFrm顧客範囲
 		
 		' While the list is open the combo is widened to C_ComboBoxWidth at offset A; on close it
 		' shrinks back to a 20 by 20 button at offset B.
-		cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)
+		cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_A, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)
 		cbo店舗From.MaxDropDownItems = 10
 		
 	End Sub
 	
 	Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
 		
-		cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, 20, 20)
+		cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_B, gudt項目Data(C_店舗).mintPosY, 20, 20)
 		cbo店舗From.Refresh()
 		' After the From list closes, input carries on in the To box.
 		txt店舗To.Focus()
@@ -345,14 +345,14 @@ Partial Public Class mFrm顧客範囲
 	
 	Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
 		
-		cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)
+		cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_D, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, 20)
 		cbo店舗To.MaxDropDownItems = 10
 		
 	End Sub
 	
 	Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
 		
-		cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, 20, 20)
+		cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_E, gudt項目Data(C_店舗).mintPosY, 20, 20)
 		cbo店舗To.Refresh()
 		txt店舗To.Focus()
 		' After the To list closes, focus moves past the To box to the next tab stop, wrapping at
@@ -374,7 +374,7 @@ Partial Public Class mFrm顧客範囲
 		txt店舗From.Text = Format(CInt(drw店舗.Item("CD")), "####0")
 		lbl店舗NmFrom.Text = drw店舗.Item("NM")
 		
-		If gudt項目Data(1).mintCopyFlag = 1 Then
+		If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
 			txt店舗To.Text = txt店舗From.Text
 			lbl店舗NmTo.Text = lbl店舗NmFrom.Text
 		End If
@@ -461,7 +461,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt得意先From.Text = vbNullString Then
-				txt得意先From.Text = gudt項目Data(7).mlngInitFrom
+				txt得意先From.Text = gudt項目Data(C_得意先).mlngInitFrom
 				lbl得意先NmFrom.Text = fnckmf_Nm_Get(CLng(txt得意先From.Text))
 				mblnERR_On = True
 				
@@ -508,7 +508,7 @@ Partial Public Class mFrm顧客範囲
 			
 			'未入力（デフォルト値MINを表示）
 			If txt得意先To.Text = vbNullString Then
-				txt得意先To.Text = gudt項目Data(7).mlngInitTo
+				txt得意先To.Text = gudt項目Data(C_得意先).mlngInitTo
 				lbl得意先NmTo.Text = fnckmf_Nm_Get(CLng(txt得意先To.Text))
 				mblnERR_On = True
 				
@@ -541,7 +541,7 @@ Partial Public Class mFrm顧客範囲
 	Private Sub txt得意先From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt得意先From.KeyDown
 		
 		'コピー区分（項目定義の：初期値設定 「0」:標準、「1」:Fromからコピー 「2」:ToからFromへコピー）0 : 標準
-		If gudt項目Data(7).mintCopyFlag = 1 Then
+		If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
 			
 			'エンターキーを押下
 			If e.KeyCode = System.Windows.Forms.Keys.Enter Then
@@ -560,7 +560,7 @@ Partial Public Class mFrm顧客範囲
 	
 	Private Sub lbl得意先_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl得意先.MouseClick
 		
-		If gudt項目Data(7).mintToTxtFlag = 1 Then Exit Sub
+		If gudt項目Data(C_得意先).mintToTxtFlag = 1 Then Exit Sub
 		
 		Call subタグ処理()
 		
@@ -569,14 +569,14 @@ Partial Public Class mFrm顧客範囲
 	
 	Private Sub cbo得意先From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDown
 		
-		cbo得意先From.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+		cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_A, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)
 		cbo得意先From.MaxDropDownItems = 10
 		
 	End Sub
 	
 	Private Sub cbo得意先From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先From.DropDownClosed
 		
-		cbo得意先From.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, 20, 20)
+		cbo得意先From.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_B, gudt項目Data(C_得意先).mintPosY, 20, 20)
 		cbo得意先From.Refresh()
 		txt得意先To.Focus()
 		
@@ -584,14 +584,14 @@ Partial Public Class mFrm顧客範囲
 	
 	Private Sub cbo得意先To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDown
 		
-		cbo得意先to.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+		cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_D, gudt項目Data(C_得意先).mintPosY, C_ComboBoxWidth, 20)
 		cbo得意先to.MaxDropDownItems = 10
 		
 	End Sub
 	
 	Private Sub cbo得意先To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo得意先to.DropDownClosed
 		
-		cbo得意先to.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, 20, 20)
+		cbo得意先to.SetBounds(gudt項目Data(C_得意先).mintPosX + C_Left_E, gudt項目Data(C_得意先).mintPosY, 20, 20)
 		cbo得意先to.Refresh()
 		txt得意先To.Focus()
 		Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -609,7 +609,7 @@ Partial Public Class mFrm顧客範囲
 		txt得意先From.Text = Format(CLng(drw顧客.Item("CD")), "################0")
 		lbl得意先NmFrom.Text = drw顧客.Item("NM")
 		
-		If gudt項目Data(7).mintCopyFlag = 1 Then
+		If gudt項目Data(C_得意先).mintCopyFlag = 1 Then
 			txt得意先To.Text = txt得意先From.Text
 			lbl得意先NmTo.Text = lbl得意先NmFrom.Text
 		End If

@@ -129,7 +129,7 @@ Partial Public Class mFrm顧客範囲
         txt年月To.Visible = False
         cbo年月To.Visible = False
         ' When the flag is not 0, the name labels are left as they were.
-        If gudt項目Data(2).mintNoteFlag = 0 Then    '情報表示レベル０の時は非表示にする
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then    '情報表示レベル０の時は非表示にする
             lbl年月NmFrom.Visible = False
             lbl年月NmTo.Visible = False
         End If
@@ -143,7 +143,7 @@ Partial Public Class mFrm顧客範囲
         lbl日付から.Visible = False
         txt日付To.Visible = False
         cbo日付To.Visible = False
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = False
         End If
@@ -178,7 +178,7 @@ Partial Public Class mFrm顧客範囲
         lbl年月から.Visible = True
         txt年月To.Visible = True
         cbo年月To.Visible = True
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = True
             lbl年月NmTo.Visible = True
         End If
@@ -189,7 +189,7 @@ Partial Public Class mFrm顧客範囲
         lbl日付から.Visible = True
         txt日付To.Visible = True
         cbo日付To.Visible = True
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = True
         End If
@@ -207,7 +207,7 @@ Partial Public Class mFrm顧客範囲
         Call subSYyyyMm_To_SDate()
 
         ' When mintToTxtFlag is 0, the To month always follows the From month.
-        If gudt項目Data(2).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
             txt年月To.Text = txt年月From.Text
         End If
 
@@ -268,7 +268,7 @@ Partial Public Class mFrm顧客範囲
     Private Sub txt生年月日From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt生年月日From.KeyDown
 
         'コピー押下(F8キー)、設定者権限でのみコピーF
-        If gudt項目Data(10).mintCopyFlag = 1 Then
+        If gudt項目Data(C_生年月日).mintCopyFlag = 1 Then
             ' Copying is armed only on Enter, and only when item 10 allows copy. The LostFocus
             ' that follows does the copy and always clears mblnFromTo, so one Enter gives at most
             ' one copy.
@@ -338,7 +338,7 @@ Partial Public Class mFrm顧客範囲
     Private Sub lbl生年月日_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl生年月日.MouseClick
 
         ' The tag is set on whichever control has focus, not on the label.
-        If gudt項目Data(10).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_生年月日).mintToTxtFlag <> 1 Then
             Me.ActiveControl.Tag = C_生年月日F
             Call subタグ処理()
         End If
@@ -368,12 +368,12 @@ Partial Public Class mFrm顧客範囲
             cntTextBox(intWk).Text = ""
         Next
 
-        If gudt項目Data(1).mintFlag = 1 Then
+        If gudt項目Data(C_店舗).mintFlag = 1 Then
             ' With 99999 both store ends take the item defaults. Otherwise only From is set to the
             ' start-up store, and To stays empty after the clearing loop above.
             If gintIni処理店舗 = 99999 Then
-                txt店舗From.Text = gudt項目Data(1).mlngInitFrom
-                txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
+                txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                 lbl店舗NmFrom.Text = fncTenpo_Nm_Get(CType(txt店舗From.Text, Integer))
                 lbl店舗NmTo.Text = fncTenpo_Nm_Get(CType(txt店舗To.Text, Integer))
             Else
@@ -396,9 +396,9 @@ Partial Public Class mFrm顧客範囲
 
         ' The To copy sits between the two calls, so subEYyyyMm_To_EDate runs only after 年月To
         ' already matches 年月From (when mintToTxtFlag is 0).
-        If gudt項目Data(2).mintFlag = 1 Then
+        If gudt項目Data(C_年月).mintFlag = 1 Then
             Call subSYyyyMm_To_SDate()
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 txt年月To.Text = txt年月From.Text
             End If
             Call subEYyyyMm_To_EDate()
@@ -407,112 +407,112 @@ Partial Public Class mFrm顧客範囲
             txt日付To.Text = Format(gintSTART_Date, "0000/00/00")
         End If
 
-        txt分類From.Text = gudt項目Data(4).mlngInitFrom
-        txt分類To.Text = gudt項目Data(4).mlngInitTo
+        txt分類From.Text = gudt項目Data(C_分類).mlngInitFrom
+        txt分類To.Text = gudt項目Data(C_分類).mlngInitTo
 
-        txt部門From.Text = gudt項目Data(5).mlngInitFrom
-        txt部門To.Text = gudt項目Data(5).mlngInitTo
+        txt部門From.Text = gudt項目Data(C_部門).mlngInitFrom
+        txt部門To.Text = gudt項目Data(C_部門).mlngInitTo
 
-        txt商品From.Text = gudt項目Data(6).mlngInitFrom
-        txt商品To.Text = gudt項目Data(6).mlngInitTo
+        txt商品From.Text = gudt項目Data(C_商品).mlngInitFrom
+        txt商品To.Text = gudt項目Data(C_商品).mlngInitTo
 
-        txt得意先From.Text = gudt項目Data(7).mlngInitFrom
-        txt得意先To.Text = gudt項目Data(7).mlngInitTo
+        txt得意先From.Text = gudt項目Data(C_得意先).mlngInitFrom
+        txt得意先To.Text = gudt項目Data(C_得意先).mlngInitTo
 
         txt誕生基準日From.Text = Format(gintSTART_Date, "0000/00/00")
         txt誕生基準日To.Text = Format(gintSTART_Date, "0000/00/00")
 
-        txt年齢From.Text = gudt項目Data(9).mlngInitFrom
-        txt年齢To.Text = gudt項目Data(9).mlngInitTo
+        txt年齢From.Text = gudt項目Data(C_年齢).mlngInitFrom
+        txt年齢To.Text = gudt項目Data(C_年齢).mlngInitTo
 
-        txt生年月日From.Text = Format(gudt項目Data(10).mlngInitFrom, "0000/00/00")
-        txt生年月日To.Text = Format(gudt項目Data(10).mlngInitTo, "0000/00/00")
+        txt生年月日From.Text = Format(gudt項目Data(C_生年月日).mlngInitFrom, "0000/00/00")
+        txt生年月日To.Text = Format(gudt項目Data(C_生年月日).mlngInitTo, "0000/00/00")
 
-        txt地区From.Text = gudt項目Data(11).mlngInitFrom
-        txt地区To.Text = gudt項目Data(11).mlngInitTo
+        txt地区From.Text = gudt項目Data(C_地区).mlngInitFrom
+        txt地区To.Text = gudt項目Data(C_地区).mlngInitTo
 
-        txtランクFrom.Text = gudt項目Data(12).mlngInitFrom
-        txtランクto.Text = gudt項目Data(12).mlngInitTo
+        txtランクFrom.Text = gudt項目Data(C_ランク).mlngInitFrom
+        txtランクto.Text = gudt項目Data(C_ランク).mlngInitTo
 
-        txt順位From.Text = gudt項目Data(14).mlngInitFrom
-        txt順位To.Text = gudt項目Data(14).mlngInitTo
+        txt順位From.Text = gudt項目Data(C_順位).mlngInitFrom
+        txt順位To.Text = gudt項目Data(C_順位).mlngInitTo
 
         ' A 7-digit value gets a hyphen after the leading three digits, for example 1234567
         ' becomes "123-4567". The hyphen is removed again before the name lookup.
-        txt郵便From.Text = Format(gudt項目Data(13).mlngInitFrom, "##0-0000")
-        txt郵便To.Text = Format(gudt項目Data(13).mlngInitTo, "##0-0000")
+        txt郵便From.Text = Format(gudt項目Data(C_郵便).mlngInitFrom, "##0-0000")
+        txt郵便To.Text = Format(gudt項目Data(C_郵便).mlngInitTo, "##0-0000")
 
-        txt金額From.Text = gudt項目Data(15).mlngInitFrom
-        txt金額To.Text = gudt項目Data(15).mlngInitTo
+        txt金額From.Text = gudt項目Data(C_金額).mlngInitFrom
+        txt金額To.Text = gudt項目Data(C_金額).mlngInitTo
 
         '分類名称取得
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_分類).mintFlag = 1 Then
             lbl分類NmFrom.Text = fncBunri_Nm_Get(CType(txt分類From.Text, Integer))
             lbl分類NmTo.Text = fncBunri_Nm_Get(CType(txt分類To.Text, Integer))
         End If
 
         '部門名称取得
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             lbl部門NmFrom.Text = fncBumon_Nm_Get(CType(txt部門From.Text, Integer))
             lbl部門NmTo.Text = fncBumon_Nm_Get(CType(txt部門To.Text, Integer))
         End If
 
         '商品名称取得
-        If gudt項目Data(6).mintFlag = 1 Then
+        If gudt項目Data(C_商品).mintFlag = 1 Then
             lbl商品NmFrom.Text = fncSyohn_Nm_Get(CType(txt商品From.Text, Long))
             lbl商品NmTo.Text = fncSyohn_Nm_Get(CType(txt商品To.Text, Long))
         End If
 
         '得意先名称取得
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_得意先).mintFlag = 1 Then
             lbl得意先NmFrom.Text = fnckmf_Nm_Get(CType(txt得意先From.Text, Long))
             lbl得意先NmTo.Text = fnckmf_Nm_Get(CType(txt得意先To.Text, Long))
         End If
 
         '郵便番号名称取得
-        If gudt項目Data(13).mintFlag = 1 Then
+        If gudt項目Data(C_郵便).mintFlag = 1 Then
             ' The hyphen must be removed first, or the conversion to Integer fails.
             lbl郵便NmFrom.Text = Fnc郵便番号名称取得(CType(Replace(txt郵便From.Text, "-", ""), Integer))
 
             lbl郵便NmTo.Text = Fnc郵便番号名称取得(CType(Replace(txt郵便To.Text, "-", ""), Integer))
         End If
-        chk1_1.Checked = gudtチェックボックス項目Data(1).mblnchkNm1_Chk
-        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk
-        chk1_3.Checked = gudtチェックボックス項目Data(1).mblnchkNm3_Chk
-        chk1_4.Checked = gudtチェックボックス項目Data(1).mblnchkNm4_Chk
-        chk1_5.Checked = gudtチェックボックス項目Data(1).mblnchkNm5_Chk
-        chk1_6.Checked = gudtチェックボックス項目Data(1).mblnchkNm6_Chk
+        chk1_1.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm1_Chk
+        chk1_2.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm2_Chk
+        chk1_3.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm3_Chk
+        chk1_4.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm4_Chk
+        chk1_5.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm5_Chk
+        chk1_6.Checked = gudtチェックボックス項目Data(C_チェック1).mblnchkNm6_Chk
 
-        rbn1_1.Checked = gudtラジオボックス項目Data(1).mblnchkNm1_Chk
-        rbn1_2.Checked = gudtラジオボックス項目Data(1).mblnchkNm2_Chk
-        rbn1_3.Checked = gudtラジオボックス項目Data(1).mblnchkNm3_Chk
-        rbn1_4.Checked = gudtラジオボックス項目Data(1).mblnchkNm4_Chk
-        rbn1_5.Checked = gudtラジオボックス項目Data(1).mblnchkNm5_Chk
-        rbn1_6.Checked = gudtラジオボックス項目Data(1).mblnchkNm6_Chk
+        rbn1_1.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm1_Chk
+        rbn1_2.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm2_Chk
+        rbn1_3.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm3_Chk
+        rbn1_4.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm4_Chk
+        rbn1_5.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm5_Chk
+        rbn1_6.Checked = gudtラジオボックス項目Data(C_ラジオ1).mblnchkNm6_Chk
 
-        chk2_1.Checked = gudtチェックボックス項目Data(2).mblnchkNm1_Chk
-        chk2_2.Checked = gudtチェックボックス項目Data(2).mblnchkNm2_Chk
-        chk2_3.Checked = gudtチェックボックス項目Data(2).mblnchkNm3_Chk
-        chk2_4.Checked = gudtチェックボックス項目Data(2).mblnchkNm4_Chk
-        chk2_5.Checked = gudtチェックボックス項目Data(2).mblnchkNm5_Chk
-        chk2_6.Checked = gudtチェックボックス項目Data(2).mblnchkNm6_Chk
+        chk2_1.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm1_Chk
+        chk2_2.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm2_Chk
+        chk2_3.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm3_Chk
+        chk2_4.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm4_Chk
+        chk2_5.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm5_Chk
+        chk2_6.Checked = gudtチェックボックス項目Data(C_チェック2).mblnchkNm6_Chk
 
-        rbn2_1.Checked = gudtラジオボックス項目Data(2).mblnchkNm1_Chk
-        rbn2_2.Checked = gudtラジオボックス項目Data(2).mblnchkNm2_Chk
-        rbn2_3.Checked = gudtラジオボックス項目Data(2).mblnchkNm3_Chk
-        rbn2_4.Checked = gudtラジオボックス項目Data(2).mblnchkNm4_Chk
-        rbn2_5.Checked = gudtラジオボックス項目Data(2).mblnchkNm5_Chk
-        rbn2_6.Checked = gudtラジオボックス項目Data(2).mblnchkNm6_Chk
+        rbn2_1.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm1_Chk
+        rbn2_2.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm2_Chk
+        rbn2_3.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm3_Chk
+        rbn2_4.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm4_Chk
+        rbn2_5.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm5_Chk
+        rbn2_6.Checked = gudtラジオボックス項目Data(C_ラジオ2).mblnchkNm6_Chk
 
         ' Index 0 is never read. A length of 4 means a third radio group (indexes 1 to 3) was
         ' supplied; with fewer elements, rbn3_1 to rbn3_6 keep their designer state.
         If gudtラジオボックス項目Data.Length = 4 Then
-            rbn3_1.Checked = gudtラジオボックス項目Data(3).mblnchkNm1_Chk
-            rbn3_2.Checked = gudtラジオボックス項目Data(3).mblnchkNm2_Chk
-            rbn3_3.Checked = gudtラジオボックス項目Data(3).mblnchkNm3_Chk
-            rbn3_4.Checked = gudtラジオボックス項目Data(3).mblnchkNm4_Chk
-            rbn3_5.Checked = gudtラジオボックス項目Data(3).mblnchkNm5_Chk
-            rbn3_6.Checked = gudtラジオボックス項目Data(3).mblnchkNm6_Chk
+            rbn3_1.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm1_Chk
+            rbn3_2.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm2_Chk
+            rbn3_3.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm3_Chk
+            rbn3_4.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm4_Chk
+            rbn3_5.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm5_Chk
+            rbn3_6.Checked = gudtラジオボックス項目Data(C_ラジオ3).mblnchkNm6_Chk
         End If
 
         ' mblnChk_Cancel is reset so that the first LostFocus after initialisation is not skipped.
@@ -532,7 +532,7 @@ Partial Public Class mFrm顧客範囲
         End If
 
         '閲覧権限では選択できないラジオボックスは使用停止
-        If gudtラジオボックス項目Data(2).mintFlag = 1 Then
+        If gudtラジオボックス項目Data(C_ラジオ2).mintFlag = 1 Then
             If gudtCommandData(1).mstrConnand = Nothing Then
                 'nop
             Else

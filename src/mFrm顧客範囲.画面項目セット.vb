@@ -48,7 +48,7 @@ Partial Public Class mFrm顧客範囲
 			' field appears on screen comes only from mintPosX and mintPosY.
 			Select Case i
 
-				Case 1 : '1:店舗
+				Case C_店舗
 					' A field is laid out only when mintFlag is 1. Otherwise its controls keep
 					' whatever state they already had, because this routine never hides a field as
 					' a whole. It only turns controls on, apart from the few explicit hides and
@@ -155,7 +155,7 @@ Partial Public Class mFrm顧客範囲
 						End If
 					End If
 
-				Case 2 : '2:年月
+				Case C_年月
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl年月.Text = gudt項目Data(J1).mstrName
 						txt年月From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -231,7 +231,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 3 : '3:日付
+				Case C_日付
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl日付.Text = gudt項目Data(J1).mstrName
 						txt日付From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -309,7 +309,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 4 : '4:分類
+				Case C_分類
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl分類.Text = gudt項目Data(J1).mstrName
 						txt分類From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -374,7 +374,7 @@ Partial Public Class mFrm顧客範囲
 						End If
 					End If
 
-				Case 5 : '5:部門
+				Case C_部門
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl部門.Text = gudt項目Data(J1).mstrName
 						txt部門From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -441,7 +441,7 @@ Partial Public Class mFrm顧客範囲
 						End If
 					End If
 
-				Case 6 : '6:商品
+				Case C_商品
 					' Flag 2 lays the field out exactly as flag 1 does and also shows the combo
 					' beside each text box. Flag 1 shows the text boxes without combos. The same
 					' rule holds for fields 7 and 13.
@@ -517,7 +517,7 @@ Partial Public Class mFrm顧客範囲
 						End If
 					End If
 
-				Case 7 : '7:得意先
+				Case C_得意先
 					'********************************************************************
 					If gudt項目Data(J1).mintFlag = 1 Or gudt項目Data(J1).mintFlag = 2 Then
 						'********************************************************************
@@ -592,7 +592,7 @@ Partial Public Class mFrm顧客範囲
 						End If
 					End If
 
-				Case 13 : '13:郵便
+				Case C_郵便
 
 					If gudt項目Data(J1).mintFlag = 1 Or gudt項目Data(J1).mintFlag = 2 Then
 						lbl郵便.Text = gudt項目Data(J1).mstrName
@@ -672,7 +672,7 @@ Partial Public Class mFrm顧客範囲
 
 					'画面下段
 
-				Case 8 : '8:誕生基準日
+				Case C_誕生基準日
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl誕生基準日.Text = gudt項目Data(J1).mstrName
 						txt誕生基準日From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -728,7 +728,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 9 : '9:年齢
+				Case C_年齢
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl年齢.Text = gudt項目Data(J1).mstrName
 						txt年齢From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -784,7 +784,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 10 : '10:生年月日
+				Case C_生年月日
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl生年月日.Text = gudt項目Data(J1).mstrName
 						txt生年月日From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -842,7 +842,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 11 : '11:地区
+				Case C_地区
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl地区.Text = gudt項目Data(J1).mstrName
 						txt地区From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -894,7 +894,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 12 : '12:ランク
+				Case C_ランク
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lblランク.Text = gudt項目Data(J1).mstrName
 						txtランクFrom.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -947,7 +947,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 14 : '14:順位
+				Case C_順位
 					If gudt項目Data(J1).mintFlag = 1 Then
 						lbl順位.Text = gudt項目Data(J1).mstrName
 						txt順位From.TabIndex = gudt項目Data(J1).mintIndex * 2 - 1
@@ -999,7 +999,7 @@ Partial Public Class mFrm顧客範囲
 					End If
 
 
-				Case 15 : '15:金額
+				Case C_金額
 					' Only flag 1 lays out the amount field. Flag 2, which fields 6, 7 and 13
 					' accept, leaves it untouched.
 					If gudt項目Data(J1).mintFlag = 1 Then    'Mod 2013/01/07

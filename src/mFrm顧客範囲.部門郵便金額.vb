@@ -64,7 +64,7 @@ Partial Public Class mFrm顧客範囲
     ' 誕生月のクリックイベント
     Private Sub lbl誕生基準日_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl誕生基準日.MouseClick
         ' mintToTxtFlag = 1 disables the label click for this field.
-        If gudt項目Data(8).mintToTxtFlag = 1 Then
+        If gudt項目Data(C_誕生基準日).mintToTxtFlag = 1 Then
             Exit Sub
         End If
         Call subタグ処理()
@@ -102,7 +102,7 @@ Partial Public Class mFrm顧客範囲
         fncBumon_Nm_Get = ""
 
         '抽出項目として選択されている場合
-        If gudt項目Data(5).mintFlag = 1 Then
+        If gudt項目Data(C_部門).mintFlag = 1 Then
             KeyValue(0) = intCd         '部門コードを設定
             ' DataRowCollection.Find throws if gdtbBumon has no primary key. The one-element
             ' key array assumes a single key column.
@@ -137,7 +137,7 @@ Partial Public Class mFrm顧客範囲
         Else
             If txt部門From.Text = Nothing Then
                 ' An empty field gets mlngInitFrom, and its name is looked up as well.
-                txt部門From.Text = CStr(gudt項目Data(5).mlngInitFrom)
+                txt部門From.Text = CStr(gudt項目Data(C_部門).mlngInitFrom)
                 lbl部門NmFrom.Text = fncBumon_Nm_Get(CInt(txt部門From.Text))
                 mblnERR_On = True
             Else
@@ -177,7 +177,7 @@ Partial Public Class mFrm顧客範囲
         Else
             If txt部門To.Text = Nothing Then
                 ' An empty To gets mlngInitTo, then falls through to the range check below.
-                txt部門To.Text = CStr(gudt項目Data(5).mlngInitTo)
+                txt部門To.Text = CStr(gudt項目Data(C_部門).mlngInitTo)
                 lbl部門NmTo.Text = fncBumon_Nm_Get(CInt(txt部門To.Text))
                 mblnERR_On = True
             Else
@@ -213,7 +213,7 @@ Partial Public Class mFrm顧客範囲
 
     ' 部門キーダウンイベント
     Private Sub txt部門From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt部門From.KeyDown
-        If gudt項目Data(5).mintCopyFlag = 1 Then
+        If gudt項目Data(C_部門).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Or e.KeyCode = System.Windows.Forms.Keys.Home Then
                 If txt部門From.Text = Nothing Then
                     Exit Sub
@@ -229,7 +229,7 @@ Partial Public Class mFrm顧客範囲
 
     ' 部門のクリックイベント
     Private Sub lbl部門_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl部門.MouseClick
-        If gudt項目Data(5).mintToTxtFlag = 1 Then
+        If gudt項目Data(C_部門).mintToTxtFlag = 1 Then
             Exit Sub
         End If
         Call subタグ処理()
@@ -238,24 +238,24 @@ Partial Public Class mFrm顧客範囲
     ' 部門コンボボックスのドロップダウンイベント
     Private Sub cbo部門From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDown
         ' Widened only while open so the names are readable; DropDownClosed shrinks it back.
-        cbo部門From.SetBounds(gudt項目Data(5).mintPosX + C_Left_A, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
+        cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_A, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
         cbo部門From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo部門From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門From.DropDownClosed
-        cbo部門From.SetBounds(gudt項目Data(5).mintPosX + C_Left_B, gudt項目Data(5).mintPosY, 20, 20)
+        cbo部門From.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_B, gudt項目Data(C_部門).mintPosY, 20, 20)
         cbo部門From.Refresh()
         ' Focus moves on to the To field after choosing a From department.
         txt部門To.Focus()
     End Sub
 
     Private Sub cbo部門To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDown
-        cbo部門To.SetBounds(gudt項目Data(5).mintPosX + C_Left_D, gudt項目Data(5).mintPosY, C_ComboBoxWidth, 20)
+        cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_D, gudt項目Data(C_部門).mintPosY, C_ComboBoxWidth, 20)
         cbo部門To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo部門To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo部門To.DropDownClosed
-        cbo部門To.SetBounds(gudt項目Data(5).mintPosX + C_Left_E, gudt項目Data(5).mintPosY, 20, 20)
+        cbo部門To.SetBounds(gudt項目Data(C_部門).mintPosX + C_Left_E, gudt項目Data(C_部門).mintPosY, 20, 20)
         cbo部門To.Refresh()
         txt部門To.Focus()
         ' Moves on to the control after txt部門To in tab order, wrapping at the end.
@@ -274,7 +274,7 @@ Partial Public Class mFrm顧客範囲
         lbl部門NmFrom.Text = CStr(dtrow("NM"))
         ' Picking from the combo copies to To whenever mintCopyFlag is 1, with no key needed,
         ' unlike typed entry.
-        If gudt項目Data(5).mintCopyFlag = 1 Then
+        If gudt項目Data(C_部門).mintCopyFlag = 1 Then
             txt部門To.Text = txt部門From.Text
             lbl部門NmTo.Text = lbl部門NmFrom.Text
         End If
@@ -335,7 +335,7 @@ Partial Public Class mFrm顧客範囲
 
     ' 郵便キーダウンイベント
     Private Sub txt郵便From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt郵便From.KeyDown
-        If gudt項目Data(13).mintCopyFlag = 1 Then
+        If gudt項目Data(C_郵便).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txt郵便From.Text = Nothing Then
                     Exit Sub
@@ -397,7 +397,7 @@ Partial Public Class mFrm顧客範囲
 
     ' 郵便のクリックイベント
     Private Sub lbl郵便_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl郵便.MouseClick
-        If gudt項目Data(13).mintToTxtFlag = 1 Then
+        If gudt項目Data(C_郵便).mintToTxtFlag = 1 Then
             Exit Sub
         End If
 
@@ -483,12 +483,12 @@ Partial Public Class mFrm顧客範囲
 
         ' Opens 150 pixels left of the department combo's position and 352 wide, to fit postal
         ' names.
-        cbo郵便From.SetBounds(gudt項目Data(13).mintPosX + C_Left_A - 150, gudt項目Data(13).mintPosY, 352, 20)
+        cbo郵便From.SetBounds(gudt項目Data(C_郵便).mintPosX + C_Left_A - 150, gudt項目Data(C_郵便).mintPosY, 352, 20)
         cbo郵便From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo郵便From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo郵便From.DropDownClosed
-        cbo郵便From.SetBounds(gudt項目Data(13).mintPosX + C_Left_B, gudt項目Data(13).mintPosY, 20, 20)
+        cbo郵便From.SetBounds(gudt項目Data(C_郵便).mintPosX + C_Left_B, gudt項目Data(C_郵便).mintPosY, 20, 20)
         cbo郵便From.Refresh()
         txt郵便To.Focus()
     End Sub
@@ -502,7 +502,7 @@ Partial Public Class mFrm顧客範囲
         txt郵便From.Text = dtrow("CD")
         ' Only NM1 is used here, while typed entry joins NM1 and NM2.
         lbl郵便NmFrom.Text = Fnc郵便名称の整形(dtrow("NM1"))
-        If gudt項目Data(13).mintCopyFlag = 1 Then
+        If gudt項目Data(C_郵便).mintCopyFlag = 1 Then
             txt郵便To.Text = txt郵便From.Text
             lbl郵便NmTo.Text = lbl郵便NmFrom.Text
         End If
@@ -521,12 +521,12 @@ Partial Public Class mFrm顧客範囲
         Call subgdtbZipMF_Nm_Get(intTarget_Zip_CD)
         Call subGdtbZipMF_To_cbo郵便()
 
-        cbo郵便To.SetBounds(gudt項目Data(13).mintPosX + C_Left_D - 150, gudt項目Data(13).mintPosY, 352, 20)
+        cbo郵便To.SetBounds(gudt項目Data(C_郵便).mintPosX + C_Left_D - 150, gudt項目Data(C_郵便).mintPosY, 352, 20)
         cbo郵便To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo郵便To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo郵便To.DropDownClosed
-        cbo郵便To.SetBounds(gudt項目Data(13).mintPosX + C_Left_E, gudt項目Data(13).mintPosY, 20, 20)
+        cbo郵便To.SetBounds(gudt項目Data(C_郵便).mintPosX + C_Left_E, gudt項目Data(C_郵便).mintPosY, 20, 20)
         cbo郵便To.Refresh()
         txt郵便To.Focus()
     End Sub
@@ -552,7 +552,7 @@ Partial Public Class mFrm顧客範囲
         Else
             If txt金額From.Text = Nothing Then
                 ' An empty amount gets mlngInitFrom.
-                txt金額From.Text = CStr(gudt項目Data(15).mlngInitFrom)
+                txt金額From.Text = CStr(gudt項目Data(C_金額).mlngInitFrom)
                 mblnERR_On = True
             End If
             ' Copying to To is skipped for "0". Any other value is copied whenever
@@ -561,7 +561,7 @@ Partial Public Class mFrm顧客範囲
             If txt金額From.Text = "0" Then
 
             Else
-                If gudt項目Data(15).mintCopyFlag = 1 Then
+                If gudt項目Data(C_金額).mintCopyFlag = 1 Then
                     txt金額To.Text = txt金額From.Text
                 End If
             End If
@@ -582,7 +582,7 @@ Partial Public Class mFrm顧客範囲
 
         Else
             If txt金額To.Text = Nothing Then
-                txt金額To.Text = CStr(gudt項目Data(15).mlngInitTo)
+                txt金額To.Text = CStr(gudt項目Data(C_金額).mlngInitTo)
                 mblnERR_On = True
             End If
 
@@ -616,7 +616,7 @@ Partial Public Class mFrm顧客範囲
 
         Else
             If txt順位From.Text = Nothing Then
-                txt順位From.Text = CStr(gudt項目Data(14).mlngInitFrom)
+                txt順位From.Text = CStr(gudt項目Data(C_順位).mlngInitFrom)
                 mblnERR_On = True
             End If
             ' Same rule as the amount: "0" is never copied, and other values are copied when
@@ -624,7 +624,7 @@ Partial Public Class mFrm顧客範囲
             If txt順位From.Text = "0" Then
 
             Else
-                If gudt項目Data(14).mintCopyFlag = 1 Then
+                If gudt項目Data(C_順位).mintCopyFlag = 1 Then
                     txt順位To.Text = txt順位From.Text
                 End If
             End If
@@ -645,7 +645,7 @@ Partial Public Class mFrm顧客範囲
 
         Else
             If txt順位To.Text = Nothing Then
-                txt順位To.Text = CStr(gudt項目Data(14).mlngInitTo)
+                txt順位To.Text = CStr(gudt項目Data(C_順位).mlngInitTo)
                 mblnERR_On = True
             End If
 

@@ -240,9 +240,9 @@ Partial Public Class mFrm顧客範囲
         Call subGetTenpoNM()
         Call subGetBunriNM()
         Call subGetBumonNM()
-        Call subGetSyohnNM(gudt項目Data(6).mintFlag)
-        Call subGetKmfNM(gudt項目Data(7).mintFlag)
-        Call subGetZipNM(gudt項目Data(13).mintFlag)
+        Call subGetSyohnNM(gudt項目Data(C_商品).mintFlag)
+        Call subGetKmfNM(gudt項目Data(C_得意先).mintFlag)
+        Call subGetZipNM(gudt項目Data(C_郵便).mintFlag)
 
         '   システムマスター情報の取得
         With gobjSystm
@@ -269,15 +269,15 @@ Partial Public Class mFrm顧客範囲
         If Me.IsDisposed Then Exit Sub
 
         'コントロール配列にコントロールをセット
-        cntTextBox(1) = txt店舗From
-        cntTextBox(3) = txt年月From
-        cntTextBox(5) = txt日付From
-        cntTextBox(7) = txt分類From
-        cntTextBox(9) = txt部門From
-        cntTextBox(11) = txt商品From
-        cntTextBox(13) = txt得意先From
-        cntTextBox(15) = txt誕生基準日From
-        cntTextBox(17) = txt年齢From
+        cntTextBox(C_店舗F) = txt店舗From
+        cntTextBox(C_年月F) = txt年月From
+        cntTextBox(C_日付F) = txt日付From
+        cntTextBox(C_分類F) = txt分類From
+        cntTextBox(C_部門F) = txt部門From
+        cntTextBox(C_商品F) = txt商品From
+        cntTextBox(C_得意先F) = txt得意先From
+        cntTextBox(C_誕生基準日F) = txt誕生基準日From
+        cntTextBox(C_年齢F) = txt年齢From
         cntTextBox(C_生年月日F) = txt生年月日From
         cntTextBox(C_地区F) = txt地区From
         cntTextBox(C_ランクF) = txtランクFrom
@@ -285,20 +285,20 @@ Partial Public Class mFrm顧客範囲
         cntTextBox(C_順位F) = txt順位From
         cntTextBox(C_金額F) = txt金額From
 
-        cntTextBox(2) = txt店舗To
-        cntTextBox(4) = txt年月To
-        cntTextBox(6) = txt日付To
-        cntTextBox(8) = txt分類To
-        cntTextBox(10) = txt部門To
-        cntTextBox(12) = txt商品To
-        cntTextBox(14) = txt得意先To
-        cntTextBox(16) = txt誕生基準日To
+        cntTextBox(C_店舗T) = txt店舗To
+        cntTextBox(C_年月T) = txt年月To
+        cntTextBox(C_日付T) = txt日付To
+        cntTextBox(C_分類T) = txt分類To
+        cntTextBox(C_部門T) = txt部門To
+        cntTextBox(C_商品T) = txt商品To
+        cntTextBox(C_得意先T) = txt得意先To
+        cntTextBox(C_誕生基準日T) = txt誕生基準日To
         cntTextBox(C_年齢T) = txt年齢To
-        cntTextBox(20) = txt生年月日To
+        cntTextBox(C_生年月日T) = txt生年月日To
         cntTextBox(C_地区T) = txt地区To
         cntTextBox(C_ランクT) = txtランクto
         cntTextBox(C_郵便T) = txt郵便To
-        cntTextBox(28) = txt順位To
+        cntTextBox(C_順位T) = txt順位To
         cntTextBox(C_金額T) = txt金額To
 
         '   イベントハンドラー思想
