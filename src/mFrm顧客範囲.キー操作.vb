@@ -88,7 +88,7 @@ Partial Public Class mFrm顧客範囲
     ' フォーム毎サブＣＬＭ
     '-----------------------------------------------------------------
 
-    Private Sub FrmMT0707_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub Frm顧客範囲_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         '------------------------------------
         '   機能：　Form KeyUp 処理部
         '   返値：　なし
@@ -396,32 +396,32 @@ Partial Public Class mFrm顧客範囲
 
             If intHomeKey = 241 Then '(2007/05/07)
                 '郵便局(上３桁)   intKoumoku
-                Dim mlngHigh_3_Digit As Integer
+                Dim intHigh_3_Digit As Integer
                 If mintTag = C_郵便F Then
                     ' Strip the hyphen and divide by 10000 to keep the top three digits of a
                     ' seven-digit postal code. For example, "123-4567" becomes 1234567, and
                     ' Int(123.4567) gives 123. The box must hold digits, because CType of empty or
                     ' non-numeric text to Integer throws.
-                    mlngHigh_3_Digit = Int(CType(Replace(txt郵便From.Text, "-", ""), Integer) / 10000)
+                    intHigh_3_Digit = Int(CType(Replace(txt郵便From.Text, "-", ""), Integer) / 10000)
                     ' A prefix of 0 or 999 widens the lookup to the full range 0-999 instead of a
                     ' single prefix.
-                    If mlngHigh_3_Digit = 0 Or mlngHigh_3_Digit = 999 Then
+                    If intHigh_3_Digit = 0 Or intHigh_3_Digit = 999 Then
                         .mlngInCond1_From = 0
                         .mlngInCond1_To = 999
                     Else
-                        .mlngInCond1_From = mlngHigh_3_Digit
-                        .mlngInCond1_To = mlngHigh_3_Digit
+                        .mlngInCond1_From = intHigh_3_Digit
+                        .mlngInCond1_To = intHigh_3_Digit
                     End If
                 Else
                     ' Same rule as the From box, applied to the To box when the lookup started
                     ' from tag C_郵便T.
-                    mlngHigh_3_Digit = Int(CType(Replace(txt郵便To.Text, "-", ""), Integer) / 10000)
-                    If mlngHigh_3_Digit = 0 Or mlngHigh_3_Digit = 999 Then
+                    intHigh_3_Digit = Int(CType(Replace(txt郵便To.Text, "-", ""), Integer) / 10000)
+                    If intHigh_3_Digit = 0 Or intHigh_3_Digit = 999 Then
                         .mlngInCond1_From = 0
                         .mlngInCond1_To = 999
                     Else
-                        .mlngInCond1_From = mlngHigh_3_Digit
-                        .mlngInCond1_To = mlngHigh_3_Digit
+                        .mlngInCond1_From = intHigh_3_Digit
+                        .mlngInCond1_To = intHigh_3_Digit
                     End If
                 End If
                 .mblnInCond1_Flag = True
@@ -573,7 +573,7 @@ Partial Public Class mFrm顧客範囲
     ''' This function applies the same store rule as FncSyohn_Home_Chk and sets the same dialog
     ''' field.
     ''' </summary>
-    Private Function FncRejmf_Home_Chk() As Boolean
+    Private Function FncRegmf_Home_Chk() As Boolean
         '--------------------------------
         '   機能：　ホーム対策に値の重複を対処する
         '   返値：　なし
@@ -598,7 +598,7 @@ Partial Public Class mFrm顧客範囲
             End If
         End If
 
-        FncRejmf_Home_Chk = wk
+        FncRegmf_Home_Chk = wk
     End Function
 
 End Class

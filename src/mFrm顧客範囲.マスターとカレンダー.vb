@@ -62,7 +62,7 @@ Partial Public Class mFrm顧客範囲
                     Else
                         ' If the text is not a real date, the calendar opens on gintSTART_Date,
                         ' shown as its eight digits split into yyyy/mm/dd.
-                        .mclMCalender1.SelectionEnd() = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月の選択"
                 Case C_年月T
@@ -71,7 +71,7 @@ Partial Public Class mFrm顧客範囲
                     If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
-                        .mclMCalender1.SelectionEnd() = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月の選択"
                 Case C_日付F
@@ -80,7 +80,7 @@ Partial Public Class mFrm顧客範囲
                     ' Date fields take the full eight digits: "2008/06/15" becomes 20080615 and is
                     ' formatted back as "2008/06/15".
                     If IsDate(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -90,7 +90,7 @@ Partial Public Class mFrm顧客範囲
                     .Top = gudt項目Data(C_日付).mintPosY + 28
                     .Left = gudt項目Data(C_日付).mintPosX + C_Left_E
                     If IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -99,7 +99,7 @@ Partial Public Class mFrm顧客範囲
                     .Top = gudt項目Data(C_誕生基準日).mintPosY + 28
                     .Left = gudt項目Data(C_誕生基準日).mintPosX + C_Left_B
                     If IsDate(Format(CInt(Replace(txt誕生基準日From.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt誕生基準日From.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt誕生基準日From.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -109,7 +109,7 @@ Partial Public Class mFrm顧客範囲
                     .Top = gudt項目Data(C_生年月日).mintPosY + 28
                     .Left = gudt項目Data(C_生年月日).mintPosX + C_Left_B
                     If IsDate(Format(CInt(Replace(txt生年月日From.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt生年月日From.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt生年月日From.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -118,7 +118,7 @@ Partial Public Class mFrm顧客範囲
                     .Top = gudt項目Data(C_生年月日).mintPosY + 28
                     .Left = gudt項目Data(C_生年月日).mintPosX + C_Left_E
                     If IsDate(Format(CInt(Replace(txt生年月日To.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd() = Format(Format(CInt(Replace(txt生年月日To.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd() = Format(CInt(Replace(txt生年月日To.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd() = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -173,7 +173,6 @@ Partial Public Class mFrm顧客範囲
             Case C_年月F
                 ' The picked date is reduced to year and month, e.g. June 2008 gives 200806, shown
                 ' as "2008/06".
-                IntYyyyMM = CInt(Format(dtmOutdate, "yyyyMM"))
                 IntYyyyMM = CInt(Format(dtmOutdate, "yyyyMM"))
                 txt年月From.Text = Format(IntYyyyMM, "0000/00")
 

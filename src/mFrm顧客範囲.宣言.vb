@@ -28,8 +28,7 @@ Partial Public Class mFrm顧客範囲
     Const C_F中止 As Integer = 3                '//中止F
     ''' <summary>
     ''' These values are key slots, not F-key labels. As the trailing comments give, F4 is slot 5
-    ''' and F5 is slot 6. Each constant needs its own number, and the gaps in 1, 3, 5–8, 12, 13 and
-    ''' 17 leave free values for new keys.
+    ''' and F5 is slot 6. Each constant needs its own number.
     ''' </summary>
     Const C_F印刷 As Integer = 5                '//F4:印刷ﾀﾞｲｱﾛｸﾞ表示 Fkey(5)
     Const C_F即印刷 As Integer = 6              '//F5:即 印 刷       Fkey(6)

@@ -140,11 +140,11 @@ Partial Public Class mFrm顧客範囲
 	''' </summary>
 	Private Sub sub生年月日の取得()
 		'生年月日の取得
-		Dim lngnen As Integer
+		Dim int年数 As Integer
 		Dim dtm誕生日 As Date
 		dtm誕生日 = CDate(txt誕生基準日From.Text)
-		lngnen = CInt(txt年齢From.Text) * -1
-		dtm誕生日 = dtm誕生日.AddYears(lngnen)
+		int年数 = CInt(txt年齢From.Text) * -1
+		dtm誕生日 = dtm誕生日.AddYears(int年数)
 		txt生年月日To.Text = Format(dtm誕生日, "yyyy/MM/dd")
 		txt生年月日To.Refresh()
 		
@@ -156,8 +156,8 @@ Partial Public Class mFrm顧客範囲
 			dtm誕生日 = CDate(txt誕生基準日From.Text)
 			' One year more than the To age, then one day forward, so the oldest birthday still
 			' counted is the day after that person would turn To + 1.
-			lngnen = (CInt(txt年齢To.Text) * -1) - 1
-			dtm誕生日 = dtm誕生日.AddYears(lngnen)
+			int年数 = (CInt(txt年齢To.Text) * -1) - 1
+			dtm誕生日 = dtm誕生日.AddYears(int年数)
 			dtm誕生日 = dtm誕生日.AddDays(+1)
 			txt生年月日From.Text = Format(dtm誕生日, "yyyy/MM/dd")
 		End If
@@ -638,7 +638,7 @@ Partial Public Class mFrm顧客範囲
 		If mblnChk_Cancel Then
 		Else
 			
-			gobjTanto.mintKAISYA = CInt(gintIni会社)
+			gobjTanto.mintKAISYA = gintIni会社
 			gobjTanto.mlngCD = lngTanto_CD
 			If gobjTanto.fncTANTO_Check Then
 				If gobjTanto.mintPassWord = 0 Or blnCheck = False Then
@@ -694,7 +694,7 @@ Partial Public Class mFrm顧客範囲
 		Do Until blnChk
 			
 			sub担当者変更(lngTanto_CD, False)
-			gobjTanto.mintKAISYA = CInt(gintIni会社)
+			gobjTanto.mintKAISYA = gintIni会社
 			gobjTanto.mlngCD = CLng(CntHP.mcntHP_NAME(8))
 			blnChk = gobjTanto.fncTANTO_Check
 			

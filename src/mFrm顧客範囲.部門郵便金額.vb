@@ -435,9 +435,9 @@ Partial Public Class mFrm顧客範囲
     End Function
 
     Public Function Fnc郵便名称の整形(ByVal strName As String) As String
-        Dim lngLen As Integer
+        Dim intLen As Integer
         Dim strIppan As String
-        Dim lngStr_Pos As Integer
+        Dim intStr_Pos As Integer
         Dim strCD() As Char = {"府"c, "県"c, "道"c}
 
 
@@ -445,18 +445,18 @@ Partial Public Class mFrm顧客範囲
 
         ' Mid is 1-based and IndexOf is 0-based, which accounts for the +4 and +2 offsets
         ' below. The length argument always covers the rest of the string.
-        lngLen = Len(strName)
+        intLen = Len(strName)
         ' "東京都" is three characters: a match at position p keeps the text from p + 3
         ' (0-based). For example, "東京都千代田区" gives "千代田区".
-        lngStr_Pos = strName.IndexOf("東京都", 0)
-        If lngStr_Pos >= 0 Then
-            strIppan = Mid(strName, lngStr_Pos + 4, lngLen - lngStr_Pos)                   '一般住所の取得
+        intStr_Pos = strName.IndexOf("東京都", 0)
+        If intStr_Pos >= 0 Then
+            strIppan = Mid(strName, intStr_Pos + 4, intLen - intStr_Pos)                   '一般住所の取得
         Else
             ' Otherwise the text after the first 府, 県 or 道 is kept. For example, "大阪府大阪市"
             ' gives "大阪市". When none is present, IndexOfAny gives -1 and Mid(strName, 1, …)
             ' returns the whole name; an empty name returns "".
-            lngStr_Pos = strName.IndexOfAny(strCD, 0)
-            strIppan = Mid(strName, lngStr_Pos + 2, lngLen - lngStr_Pos)                   '一般住所の取得
+            intStr_Pos = strName.IndexOfAny(strCD, 0)
+            strIppan = Mid(strName, intStr_Pos + 2, intLen - intStr_Pos)                   '一般住所の取得
         End If
 
         Return strIppan

@@ -371,8 +371,7 @@ Partial Public Class mFrm顧客範囲
     Public Sub subFkey_Function()
         Dim i As Integer
 
-        ' C_ランクT is the upper bound of the function keys copied into CntFP.
-        For i = 1 To C_ランクT
+        For i = 1 To UBound(Fkey)
             CntFP.mcntFPintF_FUNC(i) = Fkey(i)
         Next
 

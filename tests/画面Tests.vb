@@ -35,7 +35,7 @@ Public Class 画面Tests
     End Sub
 End Class
 
-'   開始と終了: 接続、チェック・ラジオ、呼び出し側へのイベント(issue 6)
+'   開始と終了: 接続、チェック・ラジオ、呼び出し側へのイベント
 <TestFixture()>
 Public Class 開始終了Tests
     Inherits clsテスト画面

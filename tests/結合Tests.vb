@@ -1,4 +1,4 @@
-'   画面の中の結び付けと取り違え(issue 5)
+'   画面の中の結び付けと取り違え
 <TestFixture()>
 Public Class 結合Tests
     Inherits clsテスト画面
